@@ -1,0 +1,430 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the first data set. Every loader writes kazz, aa(1..6) and indices 1 to 40 of each
+    ''' parallel array, so calling one replaces the whole previous set with nothing left over.
+    ''' </summary>
+    Sub r6541()
+        kazz = 89
+        aa(1) = 30
+        aa(2) = 11
+        aa(3) = 7
+        aa(4) = 15
+        aa(5) = 18
+        aa(6) = 18
+        ' Each combination is three distinct digits from 1 to 6. Entries are ordered by their dmk2
+        ' count, highest first; in this set that runs from 5 down to 1.
+        dmk(1) = 145
+        ' Assigning 5 to a String array element stores "5", so any arithmetic on dmk2 elsewhere
+        ' depends on converting the text back.
+        dmk2(1) = 5
+        hhai(1) = 2238
+        dmk(2) = 452
+        dmk2(2) = 4
+        hhai(2) = 7597
+        dmk(3) = 561
+        dmk2(3) = 4
+        hhai(3) = 1712
+        dmk(4) = 564
+        dmk2(4) = 4
+        hhai(4) = 36235
+        dmk(5) = 541
+        dmk2(5) = 3
+        hhai(5) = 6223
+        dmk(6) = 162
+        dmk2(6) = 3
+        hhai(6) = 4673
+        dmk(7) = 152
+        dmk2(7) = 3
+        hhai(7) = 18820
+        dmk(8) = 163
+        dmk2(8) = 2
+        hhai(8) = 3115
+        dmk(9) = 165
+        dmk2(9) = 2
+        hhai(9) = 3650
+        dmk(10) = 234
+        dmk2(10) = 2
+        hhai(10) = 8160
+        dmk(11) = 314
+        dmk2(11) = 2
+        hhai(11) = 4025
+        dmk(12) = 451
+        dmk2(12) = 2
+        hhai(12) = 11480
+        dmk(13) = 126
+        dmk2(13) = 2
+        hhai(13) = 3590
+        dmk(14) = 465
+        dmk2(14) = 2
+        hhai(14) = 7320
+        dmk(15) = 526
+        dmk2(15) = 2
+        hhai(15) = 11075
+        dmk(16) = 132
+        dmk2(16) = 2
+        hhai(16) = 3370
+        dmk(17) = 154
+        dmk2(17) = 2
+        hhai(17) = 2025
+        dmk(18) = 143
+        dmk2(18) = 2
+        hhai(18) = 6060
+        dmk(19) = 641
+        dmk2(19) = 2
+        hhai(19) = 3430
+        dmk(20) = 643
+        dmk2(20) = 2
+        hhai(20) = 2810
+        dmk(21) = 653
+        dmk2(21) = 2
+        hhai(21) = 13530
+        dmk(22) = 654
+        dmk2(22) = 2
+        hhai(22) = 2030
+        dmk(23) = 312
+        dmk2(23) = 1
+        hhai(23) = 10960
+        dmk(24) = 135
+        dmk2(24) = 1
+        hhai(24) = 3760
+        dmk(25) = 351
+        dmk2(25) = 1
+        hhai(25) = 10130
+        dmk(26) = 365
+        dmk2(26) = 1
+        hhai(26) = 10650
+        dmk(27) = 412
+        dmk2(27) = 1
+        hhai(27) = 3790
+        dmk(28) = 413
+        dmk2(28) = 1
+        hhai(28) = 4690
+        dmk(29) = 415
+        dmk2(29) = 1
+        hhai(29) = 3060
+        dmk(30) = 416
+        dmk2(30) = 1
+        hhai(30) = 7070
+        dmk(31) = 164
+        dmk2(31) = 1
+        hhai(31) = 1370
+        dmk(32) = 156
+        dmk2(32) = 1
+        hhai(32) = 9290
+        dmk(33) = 453
+        dmk2(33) = 1
+        hhai(33) = 21670
+        dmk(34) = 213
+        dmk2(34) = 1
+        hhai(34) = 7450
+        dmk(35) = 514
+        dmk2(35) = 1
+        hhai(35) = 13930
+        dmk(36) = 521
+        dmk2(36) = 1
+        hhai(36) = 8040
+        dmk(37) = 125
+        dmk2(37) = 1
+        hhai(37) = 3280
+        dmk(38) = 236
+        dmk2(38) = 1
+        hhai(38) = 35030
+        dmk(39) = 243
+        dmk2(39) = 1
+        hhai(39) = 8630
+        dmk(40) = 563
+        dmk2(40) = 1
+        hhai(40) = 5690
+
+        ' This loop has to run after all forty dmk assignments. If any element were still Nothing,
+        ' calling ToString on it would throw. Because dmk is already text, sdmk gets the same
+        ' strings, such as "145".
+        For i = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Loads the second data set. Its counts run from 15 down to 5.
+    ''' </summary>
+    Sub r6542()
+        kazz = 544
+        aa(1) = 17
+        aa(2) = 17
+        aa(3) = 8
+        aa(4) = 19
+        aa(5) = 17
+        aa(6) = 23
+
+
+        dmk(1) = 654
+        dmk2(1) = 15
+        hhai(1) = 2532
+        dmk(2) = 625
+        dmk2(2) = 14
+        hhai(2) = 2997
+        dmk(3) = 652
+        dmk2(3) = 13
+        hhai(3) = 3486
+        dmk(4) = 562
+        dmk2(4) = 12
+        hhai(4) = 6406
+        dmk(5) = 256
+        dmk2(5) = 11
+        hhai(5) = 6690
+        dmk(6) = 645
+        dmk2(6) = 11
+        hhai(6) = 3147
+        dmk(7) = 425
+        dmk2(7) = 11
+        ' Some payouts are written as sums. The compiler folds them into one constant, so this
+        ' entry is 9359.
+        hhai(7) = 8359 + 1000
+        dmk(8) = 653
+        dmk2(8) = 11
+        hhai(8) = 5213
+        dmk(9) = 254
+        dmk2(9) = 11
+        hhai(9) = 2155 + 6000
+        dmk(10) = 162
+        dmk2(10) = 10
+        hhai(10) = 4134
+        dmk(11) = 426
+        dmk2(11) = 9
+        hhai(11) = 2834 + 1000
+        dmk(12) = 465
+        dmk2(12) = 8
+        hhai(12) = 3155 + 1000
+        dmk(13) = 546
+        dmk2(13) = 8
+        hhai(13) = 5580
+        dmk(14) = 156
+        dmk2(14) = 8
+        hhai(14) = 5523 + 1000
+        dmk(15) = 564
+        dmk2(15) = 8
+        hhai(15) = 3753
+        dmk(16) = 624
+        dmk2(16) = 8
+        hhai(16) = 4200
+        dmk(17) = 126
+        dmk2(17) = 8
+        hhai(17) = 3371
+        dmk(18) = 142
+        dmk2(18) = 8
+        hhai(18) = 7737 + 1000
+        dmk(19) = 456
+        dmk2(19) = 8
+        hhai(19) = 2963
+        dmk(20) = 461
+        dmk2(20) = 8
+        hhai(20) = 5620
+        dmk(21) = 462
+        dmk2(21) = 8
+        hhai(21) = 7362 + 1500
+        dmk(22) = 642
+        dmk2(22) = 7
+        hhai(22) = 7192 + 1500
+        dmk(23) = 463
+        dmk2(23) = 7
+        hhai(23) = 12024 + 1500
+        dmk(24) = 614
+        dmk2(24) = 7
+        hhai(24) = 6710
+        dmk(25) = 451
+        dmk2(25) = 7
+        hhai(25) = 6670
+        dmk(26) = 563
+        dmk2(26) = 7
+        hhai(26) = 5268
+        dmk(27) = 146
+        dmk2(27) = 6
+        hhai(27) = 5281
+        dmk(28) = 452
+        dmk2(28) = 6
+        hhai(28) = 4055
+        dmk(29) = 264
+        dmk2(29) = 6
+        hhai(29) = 5695
+        dmk(30) = 265
+        dmk2(30) = 6
+        hhai(30) = 3196
+        dmk(31) = 621
+        dmk2(31) = 6
+        hhai(31) = 23758 + 2000
+        dmk(32) = 346
+        dmk2(32) = 6
+        hhai(32) = 10650 + 1000
+        dmk(33) = 421
+        dmk2(33) = 6
+        hhai(33) = 8905
+        dmk(34) = 253
+        dmk2(34) = 6
+        hhai(34) = 5881
+        dmk(35) = 514
+        dmk2(35) = 6
+        hhai(35) = 9426
+        dmk(36) = 526
+        dmk2(36) = 6
+        hhai(36) = 10106
+        dmk(37) = 132
+        dmk2(37) = 6
+        hhai(37) = 4988
+        dmk(38) = 561
+        dmk2(38) = 6
+        hhai(38) = 15785 + 1000
+        dmk(39) = 263
+        dmk2(39) = 5
+        hhai(39) = 15992 + 1000
+        dmk(40) = 154
+        dmk2(40) = 5
+        hhai(40) = 7342 + 1000
+
+        For i = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Loads the third data set. Its counts run from 16 down to 5, and several entries share the
+    ''' same count.
+    ''' </summary>
+    Sub r6543()
+        kazz = 525
+        aa(1) = 15
+        aa(2) = 10
+        aa(3) = 15
+        aa(4) = 17
+        aa(5) = 21
+        aa(6) = 21
+        dmk(1) = 465
+        dmk2(1) = 16
+        hhai(1) = 2582
+        dmk(2) = 564
+        dmk2(2) = 16
+        hhai(2) = 6406 + 1000
+        dmk(3) = 653
+        dmk2(3) = 13
+        hhai(3) = 1936 + 1000
+        dmk(4) = 561
+        dmk2(4) = 12
+        hhai(4) = 6150 + 1000
+        dmk(5) = 345
+        dmk2(5) = 11
+        hhai(5) = 4727
+        dmk(6) = 614
+        dmk2(6) = 11
+        hhai(6) = 5760 + 1000
+        dmk(7) = 645
+        dmk2(7) = 11
+        hhai(7) = 1461 + 1000
+        dmk(8) = 456
+        dmk2(8) = 11
+        hhai(8) = 2785
+        dmk(9) = 542
+        dmk2(9) = 10
+        hhai(9) = 13548
+        dmk(10) = 625
+        dmk2(10) = 9
+        hhai(10) = 2876 + 1000 + 416
+        dmk(11) = 635
+        dmk2(11) = 9
+        hhai(11) = 2687 + 703
+        dmk(12) = 146
+        dmk2(12) = 9
+        hhai(12) = 5433
+        dmk(13) = 562
+        dmk2(13) = 9
+        hhai(13) = 2547 + 1000
+        dmk(14) = 526
+        dmk2(14) = 8
+        hhai(14) = 9626 + 900
+        dmk(15) = 463
+        dmk2(15) = 8
+        hhai(15) = 4305 + 1000
+        dmk(16) = 563
+        dmk2(16) = 8
+        hhai(16) = 4345
+        dmk(17) = 634
+        dmk2(17) = 7
+        hhai(17) = 2948 + 600 + 29
+        dmk(18) = 354
+        dmk2(18) = 7
+        hhai(18) = 1450 + 1000 + 850 + 270
+        dmk(19) = 164
+        dmk2(19) = 7
+        hhai(19) = 7632
+        dmk(20) = 346
+        dmk2(20) = 7
+        hhai(20) = 2614 + 1000 + 988
+        dmk(21) = 654
+        dmk2(21) = 7
+        hhai(21) = 2614 + 1000 + 508
+        dmk(22) = 135
+        dmk2(22) = 6
+        ' This sum folds to 4180. Changing any term changes only this entry.
+        hhai(22) = 554 + 1000 + 1100 + 126 + 1100 + 300
+        dmk(23) = 154
+        dmk2(23) = 6
+        hhai(23) = 5478
+        dmk(24) = 145
+        dmk2(24) = 6
+        hhai(24) = 3083
+        dmk(25) = 631
+        dmk2(25) = 6
+        hhai(25) = 5730
+        dmk(26) = 632
+        dmk2(26) = 6
+        hhai(26) = 12800
+        dmk(27) = 415
+        dmk2(27) = 6
+        hhai(27) = 4853 + 1000 + 3980 + 380
+        dmk(28) = 546
+        dmk2(28) = 6
+        hhai(28) = 2987 + 1000 + 2691
+        dmk(29) = 452
+        dmk2(29) = 6
+        hhai(29) = 7678
+        dmk(30) = 265
+        dmk2(30) = 6
+        hhai(30) = 10028
+        dmk(31) = 461
+        dmk2(31) = 6
+        hhai(31) = 11428
+        dmk(32) = 451
+        dmk2(32) = 5
+        hhai(32) = 5998
+        dmk(33) = 261
+        dmk2(33) = 5
+        hhai(33) = 3301 + 1000 + 1000 + 293
+        dmk(34) = 143
+        dmk2(34) = 5
+        hhai(34) = 1916 + 1000
+        dmk(35) = 342
+        dmk2(35) = 5
+        hhai(35) = 13880
+        dmk(36) = 153
+        dmk2(36) = 5
+        hhai(36) = 5878 + 1000
+        dmk(37) = 623
+        dmk2(37) = 5
+        hhai(37) = 19858
+        dmk(38) = 624
+        dmk2(38) = 5
+        hhai(38) = 5215 + 1000 + 325
+        dmk(39) = 165
+        dmk2(39) = 5
+        hhai(39) = 2826 + 1000
+        dmk(40) = 512
+        dmk2(40) = 5
+        ' This entry folds to 4259 + 1000 + 6000 + 175 = 11434.
+        hhai(40) = 4259 + 1000 + 6000 + 175
+
+        For i = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+
+End Class

@@ -1,0 +1,435 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Each loader overwrites kazz, aa(1 to 6) and all forty rows of dmk, dmk2, hhai and sdmk.
+    ''' Switching races therefore leaves nothing behind from the one loaded before. kazz repeats the
+    ''' kcna value noted in the comment, so keep the two equal when editing.
+    ''' </summary>
+    Sub r3412()
+        'BK-0139
+        'KCNA
+        'm 16,16
+        'kcna=523
+        kazz = 523
+        ' The six aa values total 100 in every loader, here 35+12+28+19+3+3 = 100.
+        aa(1) = 35
+        aa(2) = 12
+        aa(3) = 28
+        aa(4) = 19
+        aa(5) = 3
+        aa(6) = 3
+        ' dmk and dmk2 are String arrays, so these integer literals are stored as their digit
+        ' text; 143 becomes "143". These lines only compile with Option Strict Off.
+        dmk(1) = 143
+        ' Rows are listed in non-increasing dmk2 order, from 26 down to 4 here, so the row index
+        ' is the popularity rank and equal dmk2 values sit next to each other. A new row must be
+        ' placed to keep this order.
+        dmk2(1) = 26
+        ' Every dmk code in these tables has three distinct digits, each from 1 to 6. The hhai
+        ' value on the same index belongs to that code, so move all three lines together.
+        hhai(1) = 1668
+        dmk(2) = 142
+        dmk2(2) = 22
+        hhai(2) = 3293
+        dmk(3) = 314
+        dmk2(3) = 22
+        hhai(3) = 1750
+        dmk(4) = 134
+        dmk2(4) = 20
+        hhai(4) = 1400
+        dmk(5) = 124
+        dmk2(5) = 17
+        hhai(5) = 2455
+        dmk(6) = 123
+        dmk2(6) = 17
+        hhai(6) = 2087
+        dmk(7) = 341
+        dmk2(7) = 17
+        hhai(7) = 1655
+        dmk(8) = 342
+        dmk2(8) = 14
+        hhai(8) = 2758
+        dmk(9) = 132
+        dmk2(9) = 13
+        hhai(9) = 2081
+        dmk(10) = 413
+        dmk2(10) = 12
+        hhai(10) = 2707
+        dmk(11) = 324
+        dmk2(11) = 11
+        hhai(11) = 7311
+        dmk(12) = 213
+        dmk2(12) = 11
+        hhai(12) = 3707
+        dmk(13) = 136
+        dmk2(13) = 10
+        hhai(13) = 3434
+        dmk(14) = 241
+        dmk2(14) = 10
+        hhai(14) = 6708
+        dmk(15) = 312
+        dmk2(15) = 10
+        hhai(15) = 3004
+        dmk(16) = 346
+        dmk2(16) = 10
+        hhai(16) = 8278
+        dmk(17) = 412
+        dmk2(17) = 10
+        hhai(17) = 8258
+        dmk(18) = 145
+        dmk2(18) = 10
+        hhai(18) = 6205
+        dmk(19) = 345
+        dmk2(19) = 9
+        hhai(19) = 2985
+        dmk(20) = 231
+        dmk2(20) = 9
+        hhai(20) = 7366
+        dmk(21) = 315
+        dmk2(21) = 8
+        hhai(21) = 5247
+        dmk(22) = 316
+        dmk2(22) = 8
+        hhai(22) = 8678
+        dmk(23) = 146
+        dmk2(23) = 8
+        hhai(23) = 4371
+        dmk(24) = 416
+        dmk2(24) = 8
+        hhai(24) = 7317
+        dmk(25) = 421
+        dmk2(25) = 8
+        hhai(25) = 5560
+        dmk(26) = 432
+        dmk2(26) = 8
+        hhai(26) = 7906
+        dmk(27) = 135
+        dmk2(27) = 7
+        hhai(27) = 3021
+        dmk(28) = 431
+        dmk2(28) = 7
+        hhai(28) = 3521
+        dmk(29) = 214
+        dmk2(29) = 7
+        hhai(29) = 6035
+        dmk(30) = 435
+        dmk2(30) = 7
+        hhai(30) = 4025
+        dmk(31) = 243
+        dmk2(31) = 6
+        hhai(31) = 6060
+        dmk(32) = 234
+        dmk2(32) = 6
+        hhai(32) = 6973
+        dmk(33) = 423
+        dmk2(33) = 6
+        hhai(33) = 7553
+        dmk(34) = 436
+        dmk2(34) = 6
+        hhai(34) = 9136
+        dmk(35) = 126
+        dmk2(35) = 5
+        hhai(35) = 7610
+        dmk(36) = 125
+        dmk2(36) = 5
+        hhai(36) = 3470
+        dmk(37) = 154
+        dmk2(37) = 5
+        hhai(37) = 8234
+        dmk(38) = 451
+        dmk2(38) = 5
+        hhai(38) = 11766
+        dmk(39) = 463
+        dmk2(39) = 5
+        hhai(39) = 15448
+        dmk(40) = 351
+        dmk2(40) = 4
+        hhai(40) = 10960
+        ' This loop must run after all forty dmk rows are set. Afterwards sdmk(i) holds the same
+        ' text as dmk(i).
+        For i As Integer = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+    ''' <summary>
+    ''' Same layout and ordering rules as r3412. aa totals 41+6+30+18+4+1 = 100, and dmk2 falls from
+    ''' 24 to 3.
+    ''' </summary>
+    Sub r3415()
+        'BK-0136
+        'KCNA
+        'm 16,15
+        'kcna=354
+        kazz = 354
+        aa(1) = 41
+        aa(2) = 6
+        aa(3) = 30
+        aa(4) = 18
+        aa(5) = 4
+        aa(6) = 1
+        dmk(1) = 134
+        dmk2(1) = 24
+        hhai(1) = 1475
+        dmk(2) = 143
+        dmk2(2) = 19
+        hhai(2) = 1677
+        dmk(3) = 314
+        dmk2(3) = 18
+        hhai(3) = 1559
+        dmk(4) = 124
+        dmk2(4) = 15
+        hhai(4) = 6089
+        dmk(5) = 315
+        dmk2(5) = 14
+        hhai(5) = 3811
+        dmk(6) = 135
+        dmk2(6) = 13
+        hhai(6) = 2024
+        dmk(7) = 341
+        dmk2(7) = 12
+        hhai(7) = 1697
+        dmk(8) = 132
+        dmk2(8) = 10
+        hhai(8) = 2607
+        dmk(9) = 142
+        dmk2(9) = 10
+        hhai(9) = 2524
+        dmk(10) = 123
+        dmk2(10) = 10
+        hhai(10) = 3600
+        dmk(11) = 345
+        dmk2(11) = 10
+        hhai(11) = 3358
+        dmk(12) = 413
+        dmk2(12) = 9
+        hhai(12) = 3033
+        dmk(13) = 435
+        dmk2(13) = 9
+        hhai(13) = 4281
+        dmk(14) = 431
+        dmk2(14) = 8
+        hhai(14) = 2206
+        dmk(15) = 145
+        dmk2(15) = 8
+        hhai(15) = 3726
+        dmk(16) = 146
+        dmk2(16) = 7
+        hhai(16) = 9177
+        dmk(17) = 342
+        dmk2(17) = 7
+        hhai(17) = 2188
+        dmk(18) = 316
+        dmk2(18) = 7
+        hhai(18) = 7612
+        dmk(19) = 415
+        dmk2(19) = 6
+        hhai(19) = 2931
+        dmk(20) = 351
+        dmk2(20) = 5
+        hhai(20) = 8528
+        dmk(21) = 324
+        dmk2(21) = 5
+        hhai(21) = 7030
+        dmk(22) = 152
+        dmk2(22) = 5
+        hhai(22) = 7014
+        dmk(23) = 153
+        dmk2(23) = 5
+        hhai(23) = 3428
+        dmk(24) = 312
+        dmk2(24) = 5
+        hhai(24) = 2336
+        dmk(25) = 231
+        dmk2(25) = 4
+        hhai(25) = 5980
+        dmk(26) = 215
+        dmk2(26) = 4
+        hhai(26) = 7797
+        dmk(27) = 423
+        dmk2(27) = 4
+        hhai(27) = 4802
+        dmk(28) = 354
+        dmk2(28) = 4
+        hhai(28) = 2065
+        dmk(29) = 412
+        dmk2(29) = 4
+        hhai(29) = 4840
+        dmk(30) = 451
+        dmk2(30) = 4
+        hhai(30) = 7340
+        dmk(31) = 453
+        dmk2(31) = 4
+        hhai(31) = 28357
+        dmk(32) = 513
+        dmk2(32) = 4
+        hhai(32) = 5592
+        dmk(33) = 352
+        dmk2(33) = 3
+        hhai(33) = 7703
+        dmk(34) = 162
+        dmk2(34) = 3
+        hhai(34) = 17903
+        dmk(35) = 364
+        dmk2(35) = 3
+        hhai(35) = 10360
+        dmk(36) = 165
+        dmk2(36) = 3
+        hhai(36) = 30513
+        dmk(37) = 213
+        dmk2(37) = 3
+        hhai(37) = 10626
+        dmk(38) = 125
+        dmk2(38) = 3
+        hhai(38) = 5646
+        dmk(39) = 421
+        dmk2(39) = 3
+        hhai(39) = 7966
+        dmk(40) = 326
+        dmk2(40) = 3
+        hhai(40) = 10780
+        For i As Integer = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+    ''' <summary>
+    ''' Same layout and ordering rules as r3412. aa totals 35+6+33+19+3+4 = 100, and dmk2 falls from
+    ''' 19 to 2.
+    ''' </summary>
+    Sub r3416()
+        'BK-0349
+        'KCNA
+        'm 16,15
+        'kcna=316
+        kazz = 316
+        aa(1) = 35
+        aa(2) = 6
+        aa(3) = 33
+        aa(4) = 19
+        aa(5) = 3
+        aa(6) = 4
+        dmk(1) = 314
+        dmk2(1) = 19
+        hhai(1) = 1278
+        dmk(2) = 134
+        dmk2(2) = 13
+        hhai(2) = 1209
+        dmk(3) = 132
+        dmk2(3) = 13
+        hhai(3) = 2556
+        dmk(4) = 316
+        dmk2(4) = 13
+        hhai(4) = 2524
+        dmk(5) = 143
+        dmk2(5) = 12
+        hhai(5) = 1874
+        dmk(6) = 436
+        dmk2(6) = 12
+        hhai(6) = 5583
+        dmk(7) = 312
+        dmk2(7) = 11
+        hhai(7) = 2434
+        dmk(8) = 346
+        dmk2(8) = 11
+        hhai(8) = 2410
+        dmk(9) = 413
+        dmk2(9) = 11
+        hhai(9) = 3408
+        dmk(10) = 123
+        dmk2(10) = 11
+        hhai(10) = 3273
+        dmk(11) = 142
+        dmk2(11) = 9
+        hhai(11) = 4697
+        dmk(12) = 341
+        dmk2(12) = 8
+        hhai(12) = 1827
+        dmk(13) = 345
+        dmk2(13) = 8
+        hhai(13) = 3233
+        dmk(14) = 125
+        dmk2(14) = 8
+        hhai(14) = 8963
+        dmk(15) = 136
+        dmk2(15) = 8
+        hhai(15) = 3093
+        dmk(16) = 145
+        dmk2(16) = 8
+        hhai(16) = 3313
+        dmk(17) = 135
+        dmk2(17) = 7
+        hhai(17) = 2934
+        dmk(18) = 416
+        dmk2(18) = 6
+        hhai(18) = 7695
+        dmk(19) = 364
+        dmk2(19) = 6
+        hhai(19) = 7276
+        dmk(20) = 126
+        dmk2(20) = 5
+        hhai(20) = 8480
+        dmk(21) = 146
+        dmk2(21) = 5
+        hhai(21) = 3082
+        dmk(22) = 431
+        dmk2(22) = 5
+        hhai(22) = 2558
+        dmk(23) = 342
+        dmk2(23) = 5
+        hhai(23) = 5654
+        dmk(24) = 432
+        dmk2(24) = 4
+        hhai(24) = 7520
+        dmk(25) = 435
+        dmk2(25) = 4
+        hhai(25) = 8400
+        dmk(26) = 315
+        dmk2(26) = 4
+        hhai(26) = 2575
+        dmk(27) = 362
+        dmk2(27) = 3
+        hhai(27) = 21073
+        dmk(28) = 235
+        dmk2(28) = 3
+        hhai(28) = 33943
+        dmk(29) = 324
+        dmk2(29) = 3
+        hhai(29) = 13436
+        dmk(30) = 351
+        dmk2(30) = 3
+        hhai(30) = 6226
+        dmk(31) = 461
+        dmk2(31) = 3
+        hhai(31) = 5080
+        dmk(32) = 463
+        dmk2(32) = 3
+        hhai(32) = 11206
+        dmk(33) = 614
+        dmk2(33) = 3
+        hhai(33) = 13516
+        dmk(34) = 631
+        dmk2(34) = 3
+        hhai(34) = 4256
+        dmk(35) = 412
+        dmk2(35) = 2
+        hhai(35) = 3855
+        dmk(36) = 326
+        dmk2(36) = 2
+        hhai(36) = 9725
+        dmk(37) = 415
+        dmk2(37) = 2
+        hhai(37) = 6110
+        dmk(38) = 241
+        dmk2(38) = 2
+        hhai(38) = 10435
+        dmk(39) = 264
+        dmk2(39) = 2
+        hhai(39) = 12255
+        dmk(40) = 124
+        dmk2(40) = 2
+        hhai(40) = 2700
+        For i As Integer = 1 To 40
+            sdmk(i) = dmk(i).ToString
+        Next
+    End Sub
+End Class
