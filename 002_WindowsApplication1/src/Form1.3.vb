@@ -107,9 +107,9 @@ Partial Public Class Form1
         Print(Fln, h)
         FileClose(Fln)
         sy = System.Reflection.Assembly.GetExecutingAssembly.Location
-        ' The path must match exactly. If it does not, End stops the process here and no later
-        ' Load step runs.
-        If sy <> "C:\mkt\bken4.exe" Then
+        ' The path must name the install place (compared as Windows compares paths). If it does
+        ' not, End stops the process here and no later Load step runs.
+        If String.Compare(sy, IO.Path.GetFullPath("C:\mkt\bken4.exe"), True) <> 0 Then
             MsgBox("bken-st.exeをダブルクリックしてください")
             End
         End If

@@ -4,7 +4,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Declare Ansi Function Unlha Lib "unlha32.dll" (ByVal hWindows As IntPtr, ByRef CmdLine As String, ByRef [Console] As String, ByVal size As Integer) As Integer
 
     Sub ファイル読む()
 

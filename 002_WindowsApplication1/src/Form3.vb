@@ -320,16 +320,17 @@ Public Class Form3
 
         Dim filenam As String = FolderName0 & "\dn.txt"
         Dim Filnox As Integer = FreeFile()
+        If IO.File.Exists(filenam) Then
+            FileOpen(Filnox, filenam, OpenMode.Input)
 
-        FileOpen(Filnox, filenam, OpenMode.Input)
-
-        Do While Not EOF(Filnox)
-            Dim zn3 As String = LineInput(Filnox)
-            nr = nr + 1
-            Trace.WriteLine(zn3)
-            zn(nr) = zn3
-        Loop
-        FileClose(Filnox)
+            Do While Not EOF(Filnox)
+                Dim zn3 As String = LineInput(Filnox)
+                nr = nr + 1
+                Trace.WriteLine(zn3)
+                zn(nr) = zn3
+            Loop
+            FileClose(Filnox)
+        End If
 
         If zn(1) = "3.0" Or zn(1) = "4.0" Then
             pass = 1
