@@ -392,7 +392,7 @@ Partial Public Class Form1
         wc.Dispose()
 
         Dim s As New String(" "c, 256)
-        F = "e " & C & Mywb & " C:" & Module1.File1
+        F = "e " & C & Mywb & " c:" & Module1.File1
         Unlha(Handle, F, s, 256)
 
 
@@ -419,7 +419,7 @@ Partial Public Class Form1
         wc.Dispose()
 
         Dim s As New String(" "c, 256)
-        F = "e " & C & Mywb & " C:" & Module1.File1
+        F = "e " & C & Mywb & " c:" & Module1.File1
         Unlha(Handle, F, s, 256)
 
 

@@ -240,7 +240,7 @@ Partial Public Class Form1
                     FilePut(fno, pos, 1)
 
                     pos.a = enc.GetBytes(vt1)
-                    pos.b = enc.GetBytes(filbs)
+                    pos.b = enc.GetBytes(st(zz))
                     pos.c = enc.GetBytes(date0(r))
                     pos.d = enc.GetBytes(jc1(r))
                     pos.e = enc.GetBytes(jc4(r))
@@ -366,7 +366,7 @@ Partial Public Class Form1
             FileClose()
         Next
 
-        fil1 = String.Concat("c:", File3, "\kiroku.txt")
+        fil1 = String.Concat("c:", File3, "kiroku.txt")
         n = FreeFile()
         ' Output mode overwrites the file, so kiroku.txt only ever holds the last processed filxk.
         FileOpen(n, fil1, OpenMode.Output)

@@ -1,0 +1,63 @@
+#!/usr/bin/env bash
+# Builds, tests and starts the two programs under Mono with their stand-ins (README.md).
+#   ./run.sh build      build everything (both parts, the stand-ins, the tests)
+#   ./run.sh test       build, then run all tests
+#   ./run.sh main       start the main program (bken4.exe) from an install folder
+#   ./run.sh launcher   start the launcher (bken-st.exe), which installs and starts bken4.exe
+# The install folder is ./run/<name> unless BKEN_HOME names another.
+set -euo pipefail
+ROOT=$(cd "$(dirname "$0")" && pwd)
+export LANG=ja_JP.UTF-8 MONO_BROWSER_ENGINE=webkit
+SITE_PORT=${SITE_PORT:-18080}
+MAIN_OUT=$ROOT/002_WindowsApplication1/src/bin/Release/net48
+LAUNCHER_OUT=$ROOT/001_WindowsApplication2/src/bin/Release/net48
+
+build() {
+    dotnet build "$ROOT/bken.slnx" -c Release -v q -nologo | grep -E "error|Warn|Error" || true
+    gcc -shared -fPIC -O2 -o "$ROOT/stubs/unlha32/libunlha32.so" "$ROOT/stubs/unlha32/unlha32.c"
+    mkdir -p "$ROOT/stubs/browser/log"
+}
+
+# The stand-in assemblies and libraries that sit beside the exe.
+stand_ins() {
+    cp "$MAIN_OUT"/*.dll "$1/"
+    cp "$ROOT/stubs/DataVisualization/bin/Release/net48/System.Windows.Forms.DataVisualization.dll" "$1/"
+    cp "$ROOT/stubs/webkit/bin/Release/net48/mono-webkit.dll" "$1/"
+    cp "$ROOT/stubs/unlha32/libunlha32.so" "$1/"
+}
+
+# Lays out the main program's install place: the folder where its flat C:\mkt\... names live.
+layout_main() {
+    mkdir -p "$1"
+    stand_ins "$1"
+    cp "$MAIN_OUT/bken4.exe" "$1/C:\\mkt\\bken4.exe"
+    cp "$MAIN_OUT/bken4.exe.config" "$1/C:\\mkt\\bken4.exe.config"
+}
+
+services() {
+    if [ -z "${DISPLAY:-}" ]; then
+        export DISPLAY=:${XVFB_DISPLAY:-97}
+        pgrep -f "Xvfb $DISPLAY" >/dev/null || { Xvfb "$DISPLAY" -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 1; }
+    fi
+    if ! (exec 3<>/dev/tcp/127.0.0.1/"$SITE_PORT") 2>/dev/null; then
+        mono "$ROOT/stubs/site/bin/Release/net48/site-standin.exe" "$SITE_PORT" >"${TMPDIR:-/tmp}/site-standin.log" 2>&1 &
+        sleep 1
+    fi
+    export http_proxy=http://127.0.0.1:$SITE_PORT
+    export PATH="$ROOT/stubs/browser:$PATH"
+}
+
+case "${1:-}" in
+    build) build ;;
+    test)
+        build
+        services
+        mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe" \
+            "$ROOT/tests/bin/Release/net48/Tests.dll" --noresult --labels=Before "${@:2}" ;;
+    main)
+        HOME_DIR=${BKEN_HOME:-$ROOT/run/main}
+        layout_main "$HOME_DIR"
+        services
+        cd "$HOME_DIR" && exec mono 'C:\mkt\bken4.exe' ;;
+    *) sed -n '2,8p' "$0"; exit 2 ;;
+esac
