@@ -13,7 +13,7 @@ MAIN_OUT=$ROOT/002_WindowsApplication1/src/bin/Release/net48
 LAUNCHER_OUT=$ROOT/001_WindowsApplication2/src/bin/Release/net48
 
 build() {
-    dotnet build "$ROOT/bken.slnx" -c Release -v q -nologo | grep -E "error|Warn|Error" || true
+    dotnet build "$ROOT/bken.slnx" -c Release -v q -nologo -clp:ErrorsOnly
     gcc -shared -fPIC -O2 -o "$ROOT/stubs/unlha32/libunlha32.so" "$ROOT/stubs/unlha32/unlha32.c"
     mkdir -p "$ROOT/stubs/browser/log"
 }
@@ -51,6 +51,7 @@ case "${1:-}" in
     build) build ;;
     test)
         build
+        stand_ins "$ROOT/tests/bin/Release/net48"
         services
         mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe" \
             "$ROOT/tests/bin/Release/net48/Tests.dll" --noresult --labels=Before "${@:2}" ;;
