@@ -9,6 +9,7 @@ set -euo pipefail
 ROOT=$(cd "$(dirname "$0")" && pwd)
 export LANG=ja_JP.UTF-8 MONO_BROWSER_ENGINE=webkit
 SITE_PORT=${SITE_PORT:-18080}
+FAKE=()
 MAIN_OUT=$ROOT/002_WindowsApplication1/src/bin/Release/net48
 LAUNCHER_OUT=$ROOT/001_WindowsApplication2/src/bin/Release/net48
 
@@ -40,7 +41,7 @@ services() {
         pgrep -f "Xvfb $DISPLAY" >/dev/null || { Xvfb "$DISPLAY" -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 1; }
     fi
     if ! (exec 3<>/dev/tcp/127.0.0.1/"$SITE_PORT") 2>/dev/null; then
-        mono "$ROOT/stubs/site/bin/Release/net48/site-standin.exe" "$SITE_PORT" >"${TMPDIR:-/tmp}/site-standin.log" 2>&1 &
+        "${FAKE[@]}" mono "$ROOT/stubs/site/bin/Release/net48/site-standin.exe" "$SITE_PORT" >"${TMPDIR:-/tmp}/site-standin-$SITE_PORT.log" 2>&1 &
         sleep 1
     fi
     export http_proxy=http://127.0.0.1:$SITE_PORT
@@ -50,10 +51,13 @@ services() {
 case "${1:-}" in
     build) build ;;
     test)
+        # The tests run at 13:00 today (Debian's faketime), the site stand-in with them, so that
+        # the morning's races have results and the afternoon's have not.
         build
         stand_ins "$ROOT/tests/bin/Release/net48"
+        SITE_PORT=18081 FAKE=(faketime -f "@$(date +%F) 13:00:00")
         services
-        mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe" \
+        "${FAKE[@]}" mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe" \
             "$ROOT/tests/bin/Release/net48/Tests.dll" --noresult --labels=Before "${@:2}" ;;
     main)
         HOME_DIR=${BKEN_HOME:-$ROOT/run/main}

@@ -46,6 +46,7 @@ Public Class Program
     ''' Form1_Load.</summary>
     Public Shared Function Start() As Object
         Directory.SetCurrentDirectory(Dir)
+        Module1.pass = 0 : Module1.Filc = 0 : Module1.Filhis = Nothing : Module1.Filpas = Nothing
         WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
         WindowsApplication1.My.MyProject.Forms.Form2 = Nothing
         Dim f As Form1 = WindowsApplication1.My.MyProject.Forms.Form1
@@ -59,6 +60,11 @@ Public Class Program
         Dim f As Form1 = Start()
         Module1.pass = 1
         Return f
+    End Function
+
+    ''' <summary>The lines of one of the program's files.</summary>
+    Public Shared Function Lines(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(Dir, name))
     End Function
 
     Public Shared Function Text(name As String) As String

@@ -693,10 +693,12 @@ Partial Public Class Form1
 
         Next
         Button12.Text = "スタート"
-        ' The list item is parsed by fixed position: characters 6 and 7 go to Fbs and filbs, and
-        ' characters 10 and 11 go to Frs and Filrs.
+        ' The list item is parsed by fixed position: characters 6 and 7 go to Fbs and filbs,
+        ' characters 10 and 11 go to Frs and Filrs, and the start time, characters 0 to 4, to
+        ' simekiri.
         Fbs = ListBox4.Text.Substring(6, 2)
         Frs = ListBox4.Text.Substring(10, 2)
+        simekiri = ListBox4.Text.Substring(0, 5)
 
         filbs = ListBox4.Text.Substring(6, 2)
         Filrs = ListBox4.Text.Substring(10, 2)

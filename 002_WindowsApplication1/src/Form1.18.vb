@@ -21,7 +21,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ozgurafu = 4
+        ozgurafu = 3
         ozu()
     End Sub
 

@@ -361,7 +361,8 @@ Partial Public Class Form1
 
 
         ' Today's cache skips this block. A missing or older cache reloads the schedule from
-        ' rtm.txt into day(1) onward, with A becoming the line count.
+        ' rtm.txt into day(1) onward, with A one past the line count, as the cache leaves it for
+        ' the loop below, which stops at A - 1.
         If day(0) <> wDate Then
             wack = 0
             fshozu = 0
@@ -380,6 +381,7 @@ Partial Public Class Form1
             FileClose(FileNum)
             i = FreeFile()
             nb = 1
+            A = A + 1
         End If
 
         r2 = "固定"

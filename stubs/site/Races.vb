@@ -279,11 +279,14 @@ Module Races
         Return o.ToString()
     End Function
 
-    ' A page whose body text the readers cut into segments between '>' and '<'. pad characters
-    ' of an attribute come first, so the segments start after the reader's first character.
+    ' A page whose body text the readers cut into segments between '>' and '<', one <p> each and
+    ' no empty ones between (a reader keeps what it cut past its last segment). pad characters
+    ' of an attribute come first, so the segments start after the reader's first character; and
+    ' the page runs on to 56000 characters, past the last character any reader looks at, as the
+    ' site's pages do (a reader that runs past the end adds an empty segment at every step).
     Function Page(pad As Integer, segs As IEnumerable(Of String)) As String
-        Return "<html><head><meta charset=""utf-8""></head><body><div title=""" & New String("-"c, pad) & """></div>" &
-            String.Concat(segs.Select(Function(s) "<p>" & s & "</p>")) & "</body></html>"
+        Dim body As String = "<body><div title=""" & New String("-"c, pad) & """></div>" & String.Concat(segs.Select(Function(s) "<p>" & s))
+        Return "<html><head><meta charset=""utf-8""></head>" & body & "<div title=""" & New String("-"c, Math.Max(0, 56000 - body.Length)) & """></div></body></html>"
     End Function
 
     Function Fill(n As Integer) As List(Of String)
@@ -361,7 +364,7 @@ Module Races
 
     ''' <summary>raceresult: 3連単 then 2連単, with payout and popularity; short while not run.</summary>
     Function Result(x As Race) As String
-        If Not x.Finished() Then Return Page(0, {"レース結果はまだありません"})
+        If Not x.Finished() Then Return "<html><body><p>レース結果はまだありません</p></body></html>"
         Dim s As List(Of String) = Fill(159)
         s.AddRange({"3連単", "組番", x.Order(1).ToString(), "-", x.Order(2).ToString(), "-", x.Order(3).ToString(), "払戻金",
                     "¥" & x.Payout(3).ToString("#,0"), x.Popularity(3).ToString()})

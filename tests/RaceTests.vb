@@ -1,0 +1,122 @@
+Imports WindowsApplication1
+
+' The main window's jobs on today's races, against the site and browser stand-ins. The tests
+' run at 13:00: race 1 of every venue has run, race 12 has not.
+<TestFixture>
+Public Class RaceTests
+    Private f As Form1
+    Private vv As String
+
+    <SetUp>
+    Public Sub StartWarm()
+        f = Program.Warm()
+        vv = f.ListBox5.Items(0).ToString().Substring(0, 2)
+    End Sub
+
+    ''' <summary>The rtm.txt row of a race, as the searches put it in ListBox4, selected.</summary>
+    Private Sub ChooseRace(rr As String)
+        Dim row As String = Program.Lines("c:\mkt\fil\rtm.txt").First(Function(l) l.Substring(6, 2) = vv And l.Substring(10, 2) = rr)
+        f.ListBox4.Items.Clear()
+        f.ListBox4.Items.Add(row)
+        f.ListBox4.SelectedIndex = 0
+        Application.DoEvents()
+    End Sub
+
+    ' M3
+    <Test>
+    Public Sub TodaysProgrammeListsVenuesAndRacesByStartTime()
+        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
+        Dim venues = b.Where(Function(l) l.EndsWith("BBGN")).Select(Function(l) l.Substring(0, 2)).ToList()
+        Assert.That(f.ListBox5.Items.Cast(Of String)().Select(Function(s) s.Substring(0, 2)), [Is].EqualTo(venues))
+        Assert.That(Program.Lines("c:\mkt\fil\bfil.txt"), [Is].EqualTo(f.ListBox5.Items.Cast(Of String)().ToArray()))
+        Dim rtm As String() = Program.Lines("c:\mkt\fil\rtm.txt")
+        Assert.That(rtm.Length, [Is].EqualTo(12 * venues.Count))
+        Assert.That(rtm, [Is].EqualTo(rtm.OrderBy(Function(l) l, StringComparer.Ordinal).ToArray()))
+        Assert.That(rtm(0), Does.Match("^\d\d:\d\d \d\d# \d\dR$"))
+    End Sub
+
+    ' M4
+    <Test>
+    Public Sub VenueSelectionListsItsRacesAndFillsTheGrid()
+        f.ListBox5.SelectedIndex = 0
+        Assert.That(f.ListBox1.Items.Count, [Is].EqualTo(12))
+        Assert.That(f.ListBox1.Items.Cast(Of String)().All(Function(s) s.Substring(6, 2) = vv))
+        Assert.That(f.Label860.Text, Does.EndWith("レース"))
+    End Sub
+
+    ' M6
+    <Test>
+    Public Sub RaceDetailShowsEntrantsScoresRacerDataAndPreRaceInfo()
+        ChooseRace("12")
+        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
+        Dim block As Integer = Array.FindIndex(b, Function(l) l = vv & "BBGN")
+        Dim head As Integer = Array.FindIndex(b, block, Function(l) l.StartsWith("１２Ｒ"))
+        For i As Integer = 1 To 6
+            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(b(head + 4 + i).Substring(6, 4)))
+            Assert.That(CType(Program.Field(f, "lssu"), Label())(i).Text, Does.Match("^\d+\.\d\d$"))
+            Assert.That(CType(Program.Field(f, "lhnj"), Label())(i).Text, Does.Match("^6\.\d\d$"))
+        Next
+        Assert.That(f.Label387.Text, [Is].Not.Empty)
+        Assert.That(f.Label856.Text, [Is].EqualTo(f.Label387.Text))
+        ' Race 12 has not run: its odds are loaded.
+        Assert.That(f.Label22.Text, Does.Match("^\d+\.\d$"))
+    End Sub
+
+    ' M13, and a race with no page
+    <Test>
+    Public Sub PreRaceInfoFillsExhibitionStartAndWeather()
+        f.Label1271.Text = vv
+        f.Label1269.Text = "03"
+        Program.Click(f.Label524)
+        Dim ltenj = CType(Program.Field(f, "ltenj"), Label()), lcnc = CType(Program.Field(f, "lcnc"), Label()), lcns = CType(Program.Field(f, "lcns"), Label())
+        For i As Integer = 1 To 6
+            Assert.That(ltenj(i).Text, Does.Match("^6\.\d\d$"))
+            Assert.That(lcnc(i).Text, [Is].EqualTo(CStr(i)))
+            Assert.That(lcns(i).Text, Does.Match("^\.\d\d$"))
+        Next
+        Assert.That(f.Label599.Text, [Is].AnyOf("晴", "曇り", "雨"))
+        Assert.That(f.Label601.Text, Does.EndWith("℃"))
+
+        Dim shut As String = Enumerable.Range(1, 24).Select(Function(v) v.ToString("00")).First(Function(v) Not f.ListBox5.Items.Cast(Of String)().Any(Function(s) s.StartsWith(v)))
+        Dim sky As String = f.Label599.Text
+        f.Label1271.Text = shut
+        Program.Run(f, "クリス")
+        Program.Click(f.Label524)
+        Assert.That(ltenj(1).Text, [Is].Empty)
+        Assert.That(f.Label599.Text, [Is].EqualTo(sky))
+    End Sub
+
+    ' M8
+    <Test>
+    Public Sub RaceResultShowsTrifectaAndExactaWithPayoutAndPopularity()
+        ChooseRace("01")
+        f.Label436.Text = ""
+        Program.Click(f.Label436)
+        Dim k As String() = Program.Lines("c:\mkt\fil\kt.txt")
+        Assert.That(f.Label436.Text, Does.Match("^01R  [1-6]{3}  ¥[\d,]+  \d+$"))
+        Assert.That(f.Label435.Text, Does.Match("^01R  [1-6]-[1-6]  ¥[\d,]+  \d+$"))
+        Assert.That(f.Label435.Text.Substring(5, 1), [Is].EqualTo(f.Label436.Text.Substring(5, 1)))
+    End Sub
+
+    ' M7
+    <Test>
+    Public Sub OddsPanelShowsExactaGridFavouritesAndTrifectaLists()
+        ChooseRace("12")
+        Program.Click(f.Label24)
+        Assert.That(f.Panel7.Visible)
+        f.Button6.PerformClick()
+        Dim loz2 = CType(Program.Field(f, "loz2"), Label()), loz2h = CType(Program.Field(f, "loz2h"), Label())
+        Assert.That(loz2(1).Text, [Is].EqualTo("1-2"))
+        Assert.That(loz2h(1).Text, Does.Match("^\d+\.\d$"))
+        ' 人気順: the grid sorted by odds, cheapest first, as the favourites labels.
+        f.Button8.PerformClick()
+        Assert.That(loz2(1).Text, [Is].EqualTo(f.Label6.Text))
+        Assert.That(Val(loz2h(1).Text), [Is].LessThanOrEqualTo(Val(loz2h(2).Text)))
+        f.Button2.PerformClick()
+        Assert.That(f.ListBox10.Items.Count, [Is].EqualTo(30))
+        Program.Click(f.ListBox7)
+        Assert.That(f.Label608.Text, Does.Match("^\d+\.\d$"))
+        Assert.That(f.Label619.Text, Does.Match("^\d+\.\d-\d+\.\d$"))
+        Assert.That(f.ListBox11.Items.Count, [Is].EqualTo(20))
+    End Sub
+End Class
