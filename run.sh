@@ -52,13 +52,16 @@ case "${1:-}" in
     build) build ;;
     test)
         # The tests run at 13:00 today (Debian's faketime), the site stand-in with them, so that
-        # the morning's races have results and the afternoon's have not.
+        # the morning's races have results and the afternoon's have not; the tests of category
+        # Evening run again at 21:30, when the day's results are recorded.
         build
         stand_ins "$ROOT/tests/bin/Release/net48"
         SITE_PORT=18081 FAKE=(faketime -f "@$(date +%F) 13:00:00")
         services
-        "${FAKE[@]}" mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe" \
-            "$ROOT/tests/bin/Release/net48/Tests.dll" --noresult --labels=Before "${@:2}" ;;
+        nunit=(mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
+            "$ROOT/tests/bin/Release/net48/Tests.dll" --inprocess --noresult --labels=Before)
+        "${FAKE[@]}" "${nunit[@]}" --where "cat != Evening" "${@:2}"
+        faketime -f "@$(date +%F) 21:30:00" "${nunit[@]}" --where "cat == Evening" "${@:2}" ;;
     main)
         HOME_DIR=${BKEN_HOME:-$ROOT/run/main}
         layout_main "$HOME_DIR"

@@ -67,6 +67,36 @@ Public Class Program
         Return File.ReadAllLines(Path.Combine(Dir, name))
     End Function
 
+    ''' <summary>Writes a results file k&lt;day&gt;.txt of one venue and 12 races in the columns
+    ''' 成績書く reads; order(r) gives race r's boats in finishing order, codes(b) boat b's racer,
+    ''' who starts from course b with start timing 10 + b.</summary>
+    Public Shared Sub WriteK(day As String, vv As String, codes As String(), order As Func(Of Integer, Integer()))
+        Dim o As New List(Of String) From {vv & "KBGN", "", ""}
+        For r As Integer = 1 To 12
+            Dim ord As Integer() = order(r)
+            o.Add(Col("", 2, r.ToString().PadLeft(2) & "R       一般"))
+            o.Add("")
+            o.Add("")
+            For pos As Integer = 1 To 6
+                Dim b As Integer = ord(pos - 1), l As String = ""
+                l = Col(l, 2, pos.ToString("00")) : l = Col(l, 6, CStr(b)) : l = Col(l, 8, codes(b))
+                l = Col(l, 31, "6.7" & b) : l = Col(l, 38, CStr(b)) : l = Col(l, 43, "0." & (10 + b))
+                o.Add(Col(l, 52, "1.5" & pos & ".0"))
+            Next
+            o.AddRange({"", "", ""})
+            o.Add(Col(Col(Col("", 14, ord(0) & "-" & ord(1)), 20, "1230".PadLeft(8)), 33, "3".PadLeft(5)))
+            o.AddRange({"", "", "", ""})
+            o.Add(Col(Col(Col("", 14, ord(0) & "-" & ord(1) & "-" & ord(2)), 20, "12340".PadLeft(8)), 33, "15".PadLeft(5)))
+            o.AddRange({"", ""})
+        Next
+        o.Add(vv & "KEND")
+        File.WriteAllLines(Path.Combine(Dir, "c:\mkt\fil\k" & day & ".txt"), o)
+    End Sub
+
+    Private Shared Function Col(l As String, c As Integer, s As String) As String
+        Return l.PadRight(c).Substring(0, c) & s & If(l.Length > c + s.Length, l.Substring(c + s.Length), "")
+    End Function
+
     Public Shared Function Text(name As String) As String
         Return File.ReadAllText(Path.Combine(Dir, name))
     End Function

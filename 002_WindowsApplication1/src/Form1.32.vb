@@ -71,8 +71,8 @@ Partial Public Class Form1
             FileClose(fno)
             If n < 1 Then Continue For
 
-            Dim jun(3), fk, ten1, nd, nst, nkon, ntm As Integer
-            Dim sd, sst, skon, stm As Single
+            Dim jun(3) As Integer, fk As Integer = 0, ten1 As Integer = 0, nd As Integer = 0, nst As Integer = 0, nkon As Integer = 0, ntm As Integer = 0
+            Dim sd As Single = 0, sst As Single = 0, skon As Single = 0, stm As Single = 0
             Dim best As String = ""
             For k = 1 To n
                 If Val(c(k)) >= 1 And Val(c(k)) <= 3 Then jun(Val(c(k))) = jun(Val(c(k))) + 1
@@ -116,7 +116,7 @@ Partial Public Class Form1
                 lstim(i).Text = best.Substring(0, 1) & ":" & best.Substring(2, 4)
                 lhstim(i).Text = Int(stm / ntm / 60) & ":" & Format(stm / ntm - Int(stm / ntm / 60) * 60, "00.0")
             End If
-            lznt(i).Text = StrConv(c(1), VbStrConv.Wide)
+            lznt(i).Text = StrConv(CStr(Val(c(1))), VbStrConv.Wide)
             lznc(i).Text = co(1)
             lzns(i).Text = e(1)
             For k = 0 To 9
