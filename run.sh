@@ -35,6 +35,31 @@ layout_main() {
     cp "$MAIN_OUT/bken4.exe.config" "$1/C:\\mkt\\bken4.exe.config"
 }
 
+# Lays out the launcher: bken-st.exe in <folder>/setup, and the main program at the place it
+# copies from, Application.StartupPath & "\bken4.exe": the flat name "setup\bken4.exe".
+layout_launcher() {
+    mkdir -p "$1/setup"
+    stand_ins "$1"
+    cp "$LAUNCHER_OUT"/bken-st.exe "$LAUNCHER_OUT"/bken-st.exe.config "$LAUNCHER_OUT"/*.dll "$ROOT/stubs/unlha32/libunlha32.so" "$1/setup/"
+    cp "$MAIN_OUT/bken4.exe" "$1/setup\\bken4.exe"
+}
+
+# The update server: a copy of stubs/ftp with the main program packed as bken3.lzh, served by
+# pyftpdlib on 127.0.0.1:21 as ftp.updates.example (an /etc/hosts line, HOST.md).
+ftp_server() {
+    export BKEN_FTP_ROOT=${BKEN_FTP_ROOT:-$ROOT/run/ftp}
+    mkdir -p "$BKEN_FTP_ROOT"
+    cp -r "$ROOT/stubs/ftp/reap" "$BKEN_FTP_ROOT/"
+    mkdir -p "$BKEN_FTP_ROOT/reap/filp/bken3/bken3-txt"
+    mono "$ROOT/stubs/site/bin/Release/net48/site-standin.exe" --lzh "$BKEN_FTP_ROOT/reap/filp/bken3/bken3-lzh/bken3.lzh" bken4.exe "$MAIN_OUT/bken4.exe"
+    grep -q "ftp.updates.example" /etc/hosts || echo "127.0.0.1 ftp.updates.example" >>/etc/hosts
+    if ! (exec 3<>/dev/tcp/127.0.0.1/21) 2>/dev/null; then
+        /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -d "$BKEN_FTP_ROOT" -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD -w \
+            >"${TMPDIR:-/tmp}/ftp-standin.log" 2>&1 &
+        sleep 1
+    fi
+}
+
 services() {
     if [ -z "${DISPLAY:-}" ]; then
         export DISPLAY=:${XVFB_DISPLAY:-97}
@@ -58,6 +83,8 @@ case "${1:-}" in
         stand_ins "$ROOT/tests/bin/Release/net48"
         SITE_PORT=18081 FAKE=(faketime -f "@$(date +%F) 13:00:00")
         services
+        BKEN_FTP_ROOT=$ROOT/tests/bin/Release/net48/ftp ftp_server
+        layout_launcher "$ROOT/tests/bin/Release/net48/launcher"
         nunit=(mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
             "$ROOT/tests/bin/Release/net48/Tests.dll" --inprocess --noresult --labels=Before)
         "${FAKE[@]}" "${nunit[@]}" --where "cat != Evening" "${@:2}"
@@ -67,5 +94,11 @@ case "${1:-}" in
         layout_main "$HOME_DIR"
         services
         cd "$HOME_DIR" && exec mono 'C:\mkt\bken4.exe' ;;
+    launcher)
+        HOME_DIR=${BKEN_HOME:-$ROOT/run/launcher}
+        layout_launcher "$HOME_DIR"
+        ftp_server
+        services
+        cd "$HOME_DIR" && exec mono setup/bken-st.exe ;;
     *) sed -n '2,8p' "$0"; exit 2 ;;
 esac

@@ -45,10 +45,10 @@ Public Class Form1
 
 
 
-        If File.Exists(File0 & "\bken3.exe") = True Then
+        If File.Exists(File0 & "\bken4.exe") = True Then
             vfkt()
 
-            System.Diagnostics.Process.Start(File0 & "\bken3.exe", True)
+            System.Diagnostics.Process.Start(File0 & "\bken4.exe", True)
         Else
 
             Dim fn As String = FolderName0 & "\vfbken3.txx"
@@ -64,8 +64,8 @@ Public Class Form1
             str = Application.StartupPath
 
 
-            File.Copy(str & "\bken3.exe", File0 & "\bken3.exe")
-            System.Diagnostics.Process.Start(File0 & "\bken3.exe")
+            File.Copy(str & "\bken4.exe", File0 & "\bken4.exe")
+            System.Diagnostics.Process.Start(File0 & "\bken4.exe")
             'カーソルを通常の形状にする
             Cursor.Current = Cursors.Default
             Me.Close()
@@ -205,7 +205,7 @@ Public Class Form1
     End Sub
     Sub ダウンkt()
         On Error Resume Next
-        Dim path0 As String = "C:\mkt"
+        Dim path0 As String = File0
         Dim FTPClient1 As New System.Net.WebClient
         Dim pn As String = "ftp://ftp.updates.example/reap/filp/bken3/bken3-lzh/bken3.lzh"
 
@@ -216,7 +216,7 @@ Public Class Form1
 
         FTPClient1.Dispose()
         Dim stdat As New String(" "c, 256)
-        System.IO.File.Delete(File0 & "\bken3.exe")
+        System.IO.File.Delete(File0 & "\bken4.exe")
 
         Dim extcmd As String = "e " & path0 & "\bken3.lzh " & path0 & "\"
         Unlha(Me.Handle, extcmd, stdat, 256)

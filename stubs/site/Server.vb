@@ -6,6 +6,12 @@ Imports System.Text
 
 Module Server
     Sub Main(args As String())
+        ' --lzh <archive> <member name> <file>: writes an LHA archive of one file (the update
+        ' server's bken3.lzh) and ends.
+        If args.Length = 4 AndAlso args(0) = "--lzh" Then
+            IO.File.WriteAllBytes(args(1), Lha.Archive(args(2), IO.File.ReadAllBytes(args(3)), Now))
+            Return
+        End If
         Races.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"))
         Dim port As Integer = If(args.Length > 0, CInt(args(0)), 8080)
         Dim l As New TcpListener(IPAddress.Loopback, port)
