@@ -52,8 +52,10 @@ ftp_server() {
     cp -r "$ROOT/stubs/ftp/reap" "$BKEN_FTP_ROOT/"
     mkdir -p "$BKEN_FTP_ROOT/reap/filp/bken3/bken3-txt"
     mono "$ROOT/stubs/site/bin/Release/net48/site-standin.exe" --lzh "$BKEN_FTP_ROOT/reap/filp/bken3/bken3-lzh/bken3.lzh" bken4.exe "$MAIN_OUT/bken4.exe"
+    mkdir -p /mkt && ln -sf "$ROOT/stubs/browser/bken4.exe" /mkt/bken4.exe
     grep -q "ftp.updates.example" /etc/hosts || echo "127.0.0.1 ftp.updates.example" >>/etc/hosts
-    if ! (exec 3<>/dev/tcp/127.0.0.1/21) 2>/dev/null; then
+    pkill -f "pyftpdlib -i 127.0.0.1 -p 21" || true
+    if true; then
         /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -d "$BKEN_FTP_ROOT" -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD -w \
             >"${TMPDIR:-/tmp}/ftp-standin.log" 2>&1 &
         sleep 1
@@ -83,7 +85,8 @@ case "${1:-}" in
         stand_ins "$ROOT/tests/bin/Release/net48"
         SITE_PORT=18081 FAKE=(faketime -f "@$(date +%F) 13:00:00")
         services
-        BKEN_FTP_ROOT=$ROOT/tests/bin/Release/net48/ftp ftp_server
+        export BKEN_FTP_ROOT=$ROOT/tests/bin/Release/net48/ftp
+        ftp_server
         layout_launcher "$ROOT/tests/bin/Release/net48/launcher"
         nunit=(mono "$(ls -d ~/.nuget/packages/nunit.consolerunner/3.16.3/tools)/nunit3-console.exe"
             "$ROOT/tests/bin/Release/net48/Tests.dll" --inprocess --noresult --labels=Before)
