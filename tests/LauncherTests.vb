@@ -35,13 +35,16 @@ Public Class LauncherTests
     ' L1 and L3: a first run installs and starts the main program.
     <Test>
     Public Sub FirstRunSetsUpInstallsAndStartsTheMainProgram()
-        Dim before As Integer = Directory.GetFiles(Path.Combine(Ftp, "bken3-txt")).Length
+        For Each u As String In Directory.GetFiles(Path.Combine(Ftp, "bken3-txt"))
+            File.Delete(u)
+        Next
         Launch("4.01")
         Assert.That(Directory.Exists(Path.Combine(Home, "C:\mkt\dat\7000")))
         Assert.That(Has("C:\mkt\fil\mp1.wav") And Has("C:\mkt\fil\mp2.wav") And Has("c:\mkt\myfil\bken3.txx"))
         Dim up As String() = Directory.GetFiles(Path.Combine(Ftp, "bken3-txt"))
-        Assert.That(up.Length, [Is].EqualTo(before + 1))
-        Assert.That(File.ReadAllText(up.OrderBy(Function(f) File.GetLastWriteTime(f)).Last()), Does.Contain(Environment.UserName))
+        Assert.That(up.Length, [Is].EqualTo(1))
+        Assert.That(Path.GetFileName(up(0)), Does.StartWith("Bken3-"))
+        Assert.That(File.ReadAllText(up(0)), Does.Contain(Environment.UserName))
         Assert.That(File.ReadAllText(Path.Combine(Home, "C:\mkt\fil\vfbken3.txx")), [Is].EqualTo("3.0"))
         Assert.That(File.ReadAllBytes(Path.Combine(Home, "c:\mkt\bken4.exe")), [Is].EqualTo(File.ReadAllBytes(Path.Combine(Home, "setup\bken4.exe"))))
         ' The main program starts in the same folder: its start writes its version file.

@@ -98,21 +98,38 @@ Public Class RaceTests
         Assert.That(f.Label435.Text.Substring(5, 1), [Is].EqualTo(f.Label436.Text.Substring(5, 1)))
     End Sub
 
+    ' オッズ旧3 and オッズ旧2: the old race page's cheapest 2連単 and 3連単 odds.
+    <Test>
+    Public Sub OldPageOddsGiveTheCheapestExactaAndTrifecta()
+        Dim page As String = New Net.WebClient().DownloadString("http://www.mbrace.or.jp/od/O/" & vv & "/ON12.html")
+        Dim s As String() = page.Replace("<body>", "<br>").Split({"<br>"}, StringSplitOptions.None)
+        Dim two = Enumerable.Range(0, 30).Select(Function(i) s(Array.IndexOf(s, "２連単オッズ") + 2 + 2 * i)).Min(Function(o) Val(o))
+        Dim k3 As Integer = Array.IndexOf(s, "３連単オッズ")
+        Dim cheap As Integer = Enumerable.Range(0, 120).OrderBy(Function(i) Val(s(k3 + 2 + 2 * i))).First()
+        Program.SetField(f, "Fbs", vv)
+        Program.SetField(f, "Frs", "12")
+        Program.Run(f, "オッズ旧3")
+        Assert.That(Program.Field(f, "ozuno1"), [Is].EqualTo(If(two >= 3, "-.-", two.ToString("0.0"))))
+        Assert.That(Program.Field(f, "syoub0"), [Is].EqualTo(s(k3 + 2 + 2 * cheap)))
+        Assert.That(Program.Field(f, "syoub00"), [Is].EqualTo(s(k3 + 1 + 2 * cheap)))
+        Assert.That(Program.Field(f, "syoub2"), [Is].EqualTo(s(k3 + 1 + 2 * cheap)))
+    End Sub
+
     ' M7
     <Test>
     Public Sub OddsPanelShowsExactaGridFavouritesAndTrifectaLists()
         ChooseRace("12")
         Program.Click(f.Label24)
         Assert.That(f.Panel7.Visible)
-        f.Button6.PerformClick()
+        Program.Click(f.Button6)
         Dim loz2 = CType(Program.Field(f, "loz2"), Label()), loz2h = CType(Program.Field(f, "loz2h"), Label())
         Assert.That(loz2(1).Text, [Is].EqualTo("1-2"))
         Assert.That(loz2h(1).Text, Does.Match("^\d+\.\d$"))
         ' 人気順: the grid sorted by odds, cheapest first, as the favourites labels.
-        f.Button8.PerformClick()
+        Program.Click(f.Button8)
         Assert.That(loz2(1).Text, [Is].EqualTo(f.Label6.Text))
         Assert.That(Val(loz2h(1).Text), [Is].LessThanOrEqualTo(Val(loz2h(2).Text)))
-        f.Button2.PerformClick()
+        Program.Click(f.Button2)
         Assert.That(f.ListBox10.Items.Count, [Is].EqualTo(30))
         Program.Click(f.ListBox7)
         Assert.That(f.Label608.Text, Does.Match("^\d+\.\d$"))

@@ -94,7 +94,7 @@ Public Class RecordTests
         Program.Click(f.Label621)
         Assert.That(f.Panel19.Visible)
         Assert.That(f.Label620.Text, [Is].EqualTo(Program.Lines("c:\mkt\dat\kiroku.txt").Last() & "まで記録"))
-        f.Button5.PerformClick()
+        Program.Click(f.Button5)
         Assert.That(Program.Text("c:\mkt\dat\kiroku.txt"), [Is].EqualTo(Today.ToString("yyMMdd")))
         Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.AddDays(1).ToString("yyMMdd") & ".txt")
         Assert.That(f.ListBox5.Items.Cast(Of String)().Select(Function(s) s.Substring(0, 2)), [Is].EqualTo(b.Where(Function(l) l.EndsWith("BBGN")).Select(Function(l) l.Substring(0, 2))))

@@ -151,6 +151,9 @@ Loopb:
             d3 = FreeFile()
             ' Marks that the list came from rtm.txt, which blocks the odds fetch below.
             jal3 = 1
+            ' One past the last row, as the cache leaves c7 for the loop below, which stops at
+            ' c7 - 1.
+            c7 = c7 + 1
         End If
 
         ym1 = "固定"
