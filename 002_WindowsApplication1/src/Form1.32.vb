@@ -279,54 +279,47 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub オッズ旧2()
         On Error Resume Next
-        Dim i, j, k, jx As Integer
+        Dim j As Integer
         Dim r() As String = 区切り(RichTextBox1.Text, j)
+        Dim km(120), oz(120) As String
 
-        Dim km(120), oz(120), w As String
-        jx = 0
-        For k = 1 To j
-            If r(k) = "２連単オッズ" Then jx = k
-        Next k
-        If jx > 0 Then
-            For i = 1 To 30
-                km(i) = r(jx + i * 2 - 1)
-                oz(i) = r(jx + i * 2)
-                If oz(i) = "0.0" Then oz(i) = "999.9"
-            Next i
-            For i = 1 To 29
-                For k = i + 1 To 30
-                    If Val(oz(i)) > Val(oz(k)) Then
-                        w = oz(i) : oz(i) = oz(k) : oz(k) = w
-                        w = km(i) : km(i) = km(k) : km(k) = w
-                    End If
-                Next k
-            Next i
+        If 安い順(r, j, "２連単オッズ", 30, km, oz) Then
             ozuno1 = oz(1)
             If Val(ozuno1) >= "3.0" Then ozuno1 = "-.-"
         End If
-        jx = 0
-        For k = 1 To j
-            If r(k) = "３連単オッズ" Then jx = k
-        Next k
-        If jx > 0 Then
-            For i = 1 To 120
-                km(i) = r(jx + i * 2 - 1)
-                oz(i) = r(jx + i * 2)
-                If oz(i) = "0.0" Then oz(i) = "9999.9"
-            Next i
-            For i = 1 To 119
-                For k = i + 1 To 120
-                    If Val(oz(i)) > Val(oz(k)) Then
-                        w = oz(i) : oz(i) = oz(k) : oz(k) = w
-                        w = km(i) : km(i) = km(k) : km(k) = w
-                    End If
-                Next k
-            Next i
+        If 安い順(r, j, "３連単オッズ", 120, km, oz) Then
             syoub0 = oz(1)
             syoub00 = km(1)
             syoub2 = km(1)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Takes the n pairs of order and odds after the segment mark into km and oz, cheapest first
+    ''' ("0.0", no sale, last); False when the page has no such segment.
+    ''' </summary>
+    Private Function 安い順(r() As String, j As Integer, mark As String, n As Integer, km() As String, oz() As String) As Boolean
+        Dim i, k, jx As Integer
+        Dim w As String
+        For k = 1 To j
+            If r(k) = mark Then jx = k
+        Next k
+        If jx = 0 Then Return False
+        For i = 1 To n
+            km(i) = r(jx + i * 2 - 1)
+            oz(i) = r(jx + i * 2)
+            If oz(i) = "0.0" Then oz(i) = "9999.9"
+        Next i
+        For i = 1 To n - 1
+            For k = i + 1 To n
+                If Val(oz(i)) > Val(oz(k)) Then
+                    w = oz(i) : oz(i) = oz(k) : oz(k) = w
+                    w = km(i) : km(i) = km(k) : km(k) = w
+                End If
+            Next k
+        Next i
+        Return True
+    End Function
 
     ''' <summary>
     ''' Cuts a page into its text segments, the parts between '>' and '<' that are not blank, as
