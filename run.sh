@@ -16,7 +16,6 @@ LAUNCHER_OUT=$ROOT/001_WindowsApplication2/src/bin/Release/net48
 build() {
     dotnet build "$ROOT/bken.slnx" -c Release -v q -nologo -clp:ErrorsOnly
     gcc -shared -fPIC -O2 -o "$ROOT/stubs/unlha32/libunlha32.so" "$ROOT/stubs/unlha32/unlha32.c"
-    mkdir -p "$ROOT/stubs/browser/log"
 }
 
 # The stand-in assemblies and libraries that sit beside the exe.
@@ -72,7 +71,6 @@ services() {
         sleep 1
     fi
     export http_proxy=http://127.0.0.1:$SITE_PORT
-    export PATH="$ROOT/stubs/browser:$PATH"
 }
 
 case "${1:-}" in

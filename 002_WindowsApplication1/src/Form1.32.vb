@@ -226,10 +226,7 @@ Partial Public Class Form1
         Dim r() As String = 区切り(RichTextBox1.Text, j)
 
         ' 展示タイム: then per boat its number and exhibition time.
-        jx = 0
-        For k = 1 To j
-            If r(k) = "展示タイム" Then jx = k
-        Next k
+        jx = Array.LastIndexOf(r, "展示タイム", j)
         If jx > 0 Then
             For i = 1 To 6
                 lhnj(i).Text = r(jx + i * 2)
@@ -244,10 +241,7 @@ Partial Public Class Form1
             Next i
         End If
         ' スタート展示: then per course the boat number and its start timing.
-        jx = 0
-        For k = 1 To j
-            If r(k) = "スタート展示" Then jx = k
-        Next k
+        jx = Array.LastIndexOf(r, "スタート展示", j)
         If jx > 0 Then
             For i = 1 To 6
                 Dim bt As Integer = Val(r(jx + i * 2 - 1))
@@ -258,10 +252,7 @@ Partial Public Class Form1
             Next i
         End If
         ' 水面気象情報: then pairs of caption and value.
-        jx = 0
-        For k = 1 To j
-            If r(k) = "水面気象情報" Then jx = k
-        Next k
+        jx = Array.LastIndexOf(r, "水面気象情報", j)
         If jx > 0 Then
             Label599.Text = r(jx + 2)
             Label597.Text = r(jx + 4)
@@ -299,12 +290,10 @@ Partial Public Class Form1
     ''' ("0.0", no sale, last); False when the page has no such segment.
     ''' </summary>
     Private Function 安い順(r() As String, j As Integer, mark As String, n As Integer, km() As String, oz() As String) As Boolean
-        Dim i, k, jx As Integer
+        Dim i, k As Integer
         Dim w As String
-        For k = 1 To j
-            If r(k) = mark Then jx = k
-        Next k
-        If jx = 0 Then Return False
+        Dim jx As Integer = Array.LastIndexOf(r, mark, j)
+        If jx <= 0 Then Return False
         For i = 1 To n
             km(i) = r(jx + i * 2 - 1)
             oz(i) = r(jx + i * 2)
