@@ -62,6 +62,25 @@ Public Class RaceTests
         Assert.That(f.Label22.Text, Does.Match("^\d+\.\d$"))
     End Sub
 
+    ' M6 from the venue's list, then back to another venue
+    <Test>
+    Public Sub RaceChosenInTheVenueListShowsItsDetail()
+        f.ListBox5.SelectedIndex = 1
+        Dim v2 As String = f.ListBox5.Text.Substring(0, 2)
+        f.ListBox1.SelectedIndex = 2
+        Application.DoEvents()
+        Assert.That(f.Label1271.Text, [Is].EqualTo(v2))
+        Assert.That(f.Label1269.Text, [Is].EqualTo("03"))
+        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
+        Dim head As Integer = Array.FindIndex(b, Array.IndexOf(b, v2 & "BBGN"), Function(l) l.StartsWith("　３Ｒ"))
+        For i As Integer = 1 To 6
+            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(b(head + 4 + i).Substring(6, 4)))
+            Assert.That(CType(Program.Field(f, "lssu"), Label())(i).Text, Does.Match("^\d+\.\d\d$"))
+        Next
+        f.ListBox5.SelectedIndex = 0
+        Assert.That(f.ListBox1.Items.Cast(Of String)().Count(Function(s) s.Substring(6, 2) = vv), [Is].EqualTo(12))
+    End Sub
+
     ' M13, and a race with no page
     <Test>
     Public Sub PreRaceInfoFillsExhibitionStartAndWeather()

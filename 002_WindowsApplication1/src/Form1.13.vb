@@ -662,7 +662,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ListBox4_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+    Private Sub ListBox4_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox4.SelectedIndexChanged, ListBox1.SelectedIndexChanged
         On Error Resume Next
         ' Reloads everything for the chosen race. Errors are skipped, so a failed step leaves its
         ' fields as set before.
@@ -696,12 +696,12 @@ Partial Public Class Form1
         ' The list item is parsed by fixed position: characters 6 and 7 go to Fbs and filbs,
         ' characters 10 and 11 go to Frs and Filrs, and the start time, characters 0 to 4, to
         ' simekiri.
-        Fbs = ListBox4.Text.Substring(6, 2)
-        Frs = ListBox4.Text.Substring(10, 2)
-        simekiri = ListBox4.Text.Substring(0, 5)
+        Fbs = sender.Text.Substring(6, 2)
+        Frs = sender.Text.Substring(10, 2)
+        simekiri = sender.Text.Substring(0, 5)
 
-        filbs = ListBox4.Text.Substring(6, 2)
-        Filrs = ListBox4.Text.Substring(10, 2)
+        filbs = sender.Text.Substring(6, 2)
+        Filrs = sender.Text.Substring(10, 2)
         Label573.Text = Fbs
         Label572.Text = Frs
         Label1271.Text = Fbs
@@ -728,7 +728,7 @@ Partial Public Class Form1
                 ozu3()
 
             End If
-            If Len(ListBox4.Text) > 40 Then
+            If Len(sender.Text) > 40 Then
             End If
 
             If zen = 0 Then レース結果()
