@@ -98,5 +98,10 @@ Public Class RecordTests
         Assert.That(Program.Text("c:\mkt\dat\kiroku.txt"), [Is].EqualTo(Today.ToString("yyMMdd")))
         Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.AddDays(1).ToString("yyMMdd") & ".txt")
         Assert.That(f.ListBox5.Items.Cast(Of String)().Select(Function(s) s.Substring(0, 2)), [Is].EqualTo(b.Where(Function(l) l.EndsWith("BBGN")).Select(Function(l) l.Substring(0, 2))))
+        ' A race of tomorrow's, chosen in the venue's list, shows its entrants.
+        f.ListBox5.SelectedIndex = 0
+        f.ListBox1.SelectedIndex = 0
+        Dim head As Integer = Array.FindIndex(b, Array.IndexOf(b, f.ListBox5.Text.Substring(0, 2) & "BBGN"), Function(l) l.StartsWith("　１Ｒ"))
+        Assert.That(CType(Program.Field(f, "lna"), Label())(1).Text, [Is].EqualTo(b(head + 5).Substring(6, 4)))
     End Sub
 End Class
