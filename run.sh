@@ -54,11 +54,9 @@ ftp_server() {
     mkdir -p /mkt && ln -sf "$ROOT/stubs/browser/bken4.exe" /mkt/bken4.exe
     grep -q "ftp.updates.example" /etc/hosts || echo "127.0.0.1 ftp.updates.example" >>/etc/hosts
     pkill -f "pyftpdlib -i 127.0.0.1 -p 21" || true
-    if true; then
-        /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -d "$BKEN_FTP_ROOT" -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD -w \
-            >"${TMPDIR:-/tmp}/ftp-standin.log" 2>&1 &
-        sleep 1
-    fi
+    /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -d "$BKEN_FTP_ROOT" -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD -w \
+        >"${TMPDIR:-/tmp}/ftp-standin.log" 2>&1 &
+    sleep 1
 }
 
 services() {
