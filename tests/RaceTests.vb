@@ -22,6 +22,13 @@ Public Class RaceTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The six entrant lines of today's programme for the race whose head line starts
+    ''' with head (as "　３Ｒ") in venue v's block.</summary>
+    Private Function Entrants(v As String, head As String) As String()
+        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
+        Return b.Skip(Array.FindIndex(b, Array.IndexOf(b, v & "BBGN"), Function(l) l.StartsWith(head)) + 5).Take(6).ToArray()
+    End Function
+
     ' M3
     <Test>
     Public Sub TodaysProgrammeListsVenuesAndRacesByStartTime()
@@ -48,11 +55,9 @@ Public Class RaceTests
     <Test>
     Public Sub RaceDetailShowsEntrantsScoresRacerDataAndPreRaceInfo()
         ChooseRace("12")
-        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
-        Dim block As Integer = Array.FindIndex(b, Function(l) l = vv & "BBGN")
-        Dim head As Integer = Array.FindIndex(b, block, Function(l) l.StartsWith("１２Ｒ"))
+        Dim e As String() = Entrants(vv, "１２Ｒ")
         For i As Integer = 1 To 6
-            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(b(head + 4 + i).Substring(6, 4)))
+            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(e(i - 1).Substring(6, 4)))
             Assert.That(CType(Program.Field(f, "lssu"), Label())(i).Text, Does.Match("^\d+\.\d\d$"))
             Assert.That(CType(Program.Field(f, "lhnj"), Label())(i).Text, Does.Match("^6\.\d\d$"))
         Next
@@ -71,10 +76,9 @@ Public Class RaceTests
         Application.DoEvents()
         Assert.That(f.Label1271.Text, [Is].EqualTo(v2))
         Assert.That(f.Label1269.Text, [Is].EqualTo("03"))
-        Dim b As String() = Program.Lines("c:\mkt\fil\b" & Today.ToString("yyMMdd") & ".txt")
-        Dim head As Integer = Array.FindIndex(b, Array.IndexOf(b, v2 & "BBGN"), Function(l) l.StartsWith("　３Ｒ"))
+        Dim e As String() = Entrants(v2, "　３Ｒ")
         For i As Integer = 1 To 6
-            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(b(head + 4 + i).Substring(6, 4)))
+            Assert.That(CType(Program.Field(f, "lna"), Label())(i).Text, [Is].EqualTo(e(i - 1).Substring(6, 4)))
             Assert.That(CType(Program.Field(f, "lssu"), Label())(i).Text, Does.Match("^\d+\.\d\d$"))
         Next
         f.ListBox5.SelectedIndex = 0
