@@ -106,7 +106,7 @@ Public Class Form1
         'アップロード（ローカル→サーバー）
         FTPClient1.UploadFile(pn, FolderName0 & "\" & fn)
         FTPClient1.Dispose()
-        File.Delete(FolderName0 & "\rs3.txt")
+        File.Delete(FolderName0 & "\" & fn)
 
     End Sub
     Sub フォルダの有無kt()
@@ -162,6 +162,7 @@ Public Class Form1
                 Trace.WriteLine(s)
                 ar(ib) = s
             End While
+            FileClose(fno)
             vfo = ar(1)
         Else
 
@@ -198,7 +199,7 @@ Public Class Form1
         End While
         FileClose(fno)
 
-        If vfo < ar(1) Then
+        If Val(vfo) < Val(ar(1)) Then
             Call ダウンkt()
         End If
 
@@ -215,12 +216,13 @@ Public Class Form1
         FTPClient1.DownloadFile(pn, path0 & "\bken3.lzh")
 
         FTPClient1.Dispose()
+        If Err.Number <> 0 Then Exit Sub
         Dim stdat As New String(" "c, 256)
         System.IO.File.Delete(File0 & "\bken4.exe")
 
         Dim extcmd As String = "e " & path0 & "\bken3.lzh " & path0 & "\"
         Unlha(Me.Handle, extcmd, stdat, 256)
-        File.Delete(path0 & "\fboat.lzh")
+        File.Delete(path0 & "\bken3.lzh")
     End Sub
     Sub wavダウン()
         On Error Resume Next
