@@ -127,6 +127,7 @@ Partial Public Class Form1
         ' is still evaluated.
         Tim1 = DateTime.Now.AddHours(1).ToString("HH:mm")
 
+        If recdat(0) <> TimNow1 Then rr = rr + 1
         For pp2 = 1 To rr - 1
             kensaku = 2
             ' Both sides are zero-padded 24-hour "HH:mm", so text order matches time order
@@ -509,6 +510,7 @@ Partial Public Class Form1
 
         tt1 = 0
 
+        If recdat(0) <> TimNow1 Then rr = rr + 1
         For pp2 = 1 To rr - 1
             kensaku = 2
 
@@ -590,7 +592,7 @@ Partial Public Class Form1
 
                         If Len(renban2) > 4 Then
                             renban2 = "中止"
-                            ListBox4.Items.Add(recdat(pp2).Substring(0, 5) & " " & Filbc & "# " & Filrs & rrx.PadLeft(3) & ren2.PadLeft(6))
+                            ListBox4.Items.Add(recdat(pp2).Substring(0, 5) & " " & Filbc & "# " & Filrs & rrx.PadLeft(3) & renban2.PadLeft(6))
                         Else
                             ListBox4.Items.Add(recdat(pp2).Substring(0, 5) & " " & Filbc & "# " & Filrs & ren2.PadLeft(5) & " " & ren2n.PadLeft(6) & ren2h.PadLeft(7) & fr4.PadLeft(3) & ren3.PadLeft(6) & ren3h.PadLeft(7))
                         End If
