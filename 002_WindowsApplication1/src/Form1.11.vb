@@ -315,7 +315,7 @@ Partial Public Class Form1
         Dim sYoubi As String
         S = Date.Now.ToString("yyMMdd")
         ' The weekday is counted from Sunday and turned into its localized name.
-        sYoubi = WeekdayName(Weekday(Now, FirstDayOfWeek.Sunday), , FirstDayOfWeek.System) '曜日（日曜日始まり）
+        sYoubi = WeekdayName(Weekday(Now, FirstDayOfWeek.Sunday), , FirstDayOfWeek.Sunday) '曜日（日曜日始まり）
 
         s0 = ""
 
