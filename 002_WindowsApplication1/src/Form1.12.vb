@@ -47,7 +47,7 @@ Partial Public Class Form1
             Next
         Next
         'csv取得タイム色
-        For i = 1 To 5
+        For i = 1 To 6
             If lstim(i).Text <> "" Then
                 If id(i) = 1 Then
                     lstim(i).BackColor = Color.Yellow
@@ -102,7 +102,7 @@ Partial Public Class Form1
         For i = 1 To 6
             id(i) = 1
             For j = 1 To 6
-                If lhnj(i).Text > lhnj(j).Text Then
+                If lhnj(i).Text > lhnj(j).Text And lhnj(j).Text <> "" Then
                     id(i) = id(i) + 1
                 End If
             Next
@@ -132,7 +132,7 @@ Partial Public Class Form1
         For i = 1 To 6
             id(i) = 1
             For j = 1 To 6
-                If lhtj(i).Text > lhtj(j).Text Then
+                If lhtj(i).Text > lhtj(j).Text And lhtj(j).Text <> "" Then
                     id(i) = id(i) + 1
                 End If
             Next
@@ -276,7 +276,7 @@ Partial Public Class Form1
 
             id(i) = 1
             For j = 1 To 6
-                If lts(i).Text < lts(j).Text Then
+                If Val(lts(i).Text) < Val(lts(j).Text) Then
                     id(i) = id(i) + 1
                 End If
             Next
@@ -422,9 +422,9 @@ Partial Public Class Form1
             Next
         Next
         For i = 1 To 6
-            ' The lmo, lfn, lhst1 and lhst2 grades are guarded by lt1(i), read from index 1 here,
-            ' rather than by their own labels.
-            If lt1(i).Text <> "" Then
+            ' The lmo, lfn, lhst1 and lhst2 grades are guarded by lt1(i - 1), the same boat's lt1
+            ' label, rather than by their own labels.
+            If lt1(i - 1).Text <> "" Then
                 If id(i) = 1 Then
                     lmo(i).BackColor = Color.Yellow
                     ltu5(i).Text = "A"
@@ -449,7 +449,7 @@ Partial Public Class Form1
             Next
         Next
         For i = 1 To 6
-            If lt1(i).Text <> "" Then
+            If lt1(i - 1).Text <> "" Then
                 If id(i) = 1 Then
                     lfn(i).BackColor = Color.Yellow
                     ltu6(i).Text = "A"
@@ -476,7 +476,7 @@ Partial Public Class Form1
             Next
         Next
         For i = 1 To 6
-            If lt1(i).Text <> "" Then
+            If lt1(i - 1).Text <> "" Then
                 If id(i) = 1 Then
                     lhst1(i).BackColor = Color.Yellow
                     ltu7(i).Text = "A"
@@ -503,7 +503,7 @@ Partial Public Class Form1
                 Next
             Next
             For i = 1 To 6
-                If lt1(i).Text <> "" Then
+                If lt1(i - 1).Text <> "" Then
                     If id(i) = 1 Then
                         lhst2(i).BackColor = Color.Yellow
                         ltu8(i).Text = "A"
@@ -580,7 +580,7 @@ Partial Public Class Form1
         ' labels keep whatever they held before.
         If Filpas = "x9999ppx" Then
 
-            Dim x, xz, zz2 As Integer
+            Dim x, xz, zz2, n5, n34, s34, s12 As Integer
             Dim idd(6) As Integer
             For i = 1 To 6
                 ' Only "A" and "B" count. The lowercase "c" in the ltu2 and ltu3 columns has no
@@ -623,13 +623,26 @@ Partial Public Class Form1
             x = 0
             xz = 0
             zz2 = 0
+            n5 = 0
+            n34 = 0
+            For i = 1 To 6
+                If idd(i) >= 5 And n5 < 3 Then
+                    n5 = n5 + 1
+                End If
+                If idd(i) = 4 Or idd(i) = 3 Then
+                    n34 = n34 + 1
+                End If
+            Next
+            s34 = Math.Max(2, n5)
+            s12 = Math.Max(4, s34 + n34)
             For i = 1 To 6
 
                 If x < 3 Then
                     ' idd counts A or B grades over the ten grade columns, so it runs from 0 to
                     ' 10. Boats with 5 or more go to slots 1–3, with at most three taken. Boats
                     ' with 3–4 are placed from slot 3 onward, and boats with 1–2 from slot 5
-                    ' onward. Boats with 0 are never listed.
+                    ' onward, each group after the slots used above it. Boats with 0 are never
+                    ' listed.
                     If idd(i) >= 5 Then
                         x = x + 1
                         ltu12(x).Text = i
@@ -638,17 +651,17 @@ Partial Public Class Form1
                 If idd(i) = 4 Or idd(i) = 3 Then
                     If idd(i) = 3 Or idd(i) = 4 Then
                         xz = xz + 1
-                        ltu12(xz + 2).Text = i
+                        ltu12(s34 + xz).Text = i
                     End If
                     If xz = 1 Then
-                        ltu12(3).Text = i
+                        ltu12(s34 + 1).Text = i
                     End If
 
                 End If
                 If idd(i) = 1 Or idd(i) = 2 Then
                     If idd(i) = 2 Or idd(i) = 1 Then
                         zz2 = zz2 + 1
-                        ltu12(zz2 + 4).Text = i
+                        ltu12(s12 + zz2).Text = i
                     End If
 
                 End If
