@@ -50,7 +50,7 @@ Partial Public Class Form1
                 End If
             Next ii
         Next i
-        For i = 1 To 5
+        For i = 1 To 6
 
             If lstim(i).Text <> "" Then
                 If R4(i) = 1 Then
@@ -103,7 +103,7 @@ Partial Public Class Form1
             R4(i) = 1
             For ii = 1 To 6
                 ' Text comparison again: the smallest string gets rank 1.
-                If lhnj(i).Text > lhnj(ii).Text Then
+                If lhnj(i).Text > lhnj(ii).Text And lhnj(ii).Text <> "" Then
                     R4(i) = R4(i) + 1
                 End If
             Next ii
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Next i
         For i = 1 To 6
 
-            If lt1(i).Text <> "" Then
+            If lt1(i - 1).Text <> "" Then
                 If R4(i) = 1 Then
                     lmo(i).BackColor = System.Drawing.Color.Yellow
                     ltu5(i).Text = "A"
@@ -426,7 +426,7 @@ Partial Public Class Form1
         Next i
         For i = 1 To 6
 
-            If lt1(i).Text <> "" Then
+            If lt1(i - 1).Text <> "" Then
                 If R4(i) = 1 Then
                     lfn(i).BackColor = System.Drawing.Color.Yellow
                     ltu6(i).Text = "A"
@@ -457,7 +457,7 @@ Partial Public Class Form1
         Next i
         For i = 1 To 6
 
-            If lt1(i).Text <> "" Then
+            If lt1(i - 1).Text <> "" Then
                 If R4(i) = 1 Then
                     lhst1(i).BackColor = System.Drawing.Color.Yellow
                     ltu7(i).Text = "A"
@@ -488,7 +488,7 @@ Partial Public Class Form1
             Next i
             For i = 1 To 6
 
-                If lt1(i).Text <> "" Then
+                If lt1(i - 1).Text <> "" Then
                     If R4(i) = 1 Then
                         lhst2(i).BackColor = System.Drawing.Color.Yellow
                         ltu8(i).Text = "A"
@@ -679,6 +679,7 @@ Partial Public Class Form1
         Frs = ""
         filbs = ""
         Filbc = ""
+        Filrs = ""
         Panel10.Left = 331
         ' The time is zero-padded and 24-hour, so the text comparisons with "08:00" and simekiri
         ' are chronological while simekiri uses the same layout.
