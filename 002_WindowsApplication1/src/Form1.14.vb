@@ -145,6 +145,7 @@ Partial Public Class Form1
         Ssnk = New Long(9) {}
 
         Dim ssdata As New System.IO.StreamReader(urll, System.Text.Encoding.Default)
+        ssdata.Close()
         dm1 = New String(30) {}
         ' The text parsed is what RichTextBox1 holds now. The page loaded into WebBrowser1 above
         ' is not read here.
@@ -359,6 +360,7 @@ Partial Public Class Form1
         Ssnk = New Long(9) {}
 
         Dim ssdata As New System.IO.StreamReader(urll, System.Text.Encoding.Default)
+        ssdata.Close()
         dm1 = New String(30) {}
         Dim stxx As String = RichTextBox1.Text
         mnk = CStr(Len(stxx))
@@ -495,6 +497,7 @@ Partial Public Class Form1
         Ssnk = New Long(9) {}
 
         Dim ssdata As New System.IO.StreamReader(urll, System.Text.Encoding.Default)
+        ssdata.Close()
         dm1 = New String(30) {}
         Dim stxx As String = RichTextBox1.Text
         mnk = CStr(Len(stxx))
