@@ -79,6 +79,7 @@ Partial Public Class Form1
         Dim dal1() As Long
         Dim asr As Integer
         Dim sr As New IO.StreamReader(path, System.Text.Encoding.Default)
+        sr.Close()
         Dim kz(30) As String
         ' The markup is read from RichTextBox1's text, not from WebBrowser1, and anything under
         ' 3000 characters ends the routine.
@@ -329,8 +330,8 @@ Partial Public Class Form1
 
 
         ' Sums the odds per first boat. Each string odds value is converted for the addition and
-        ' the result is stored back as an Integer.
-        Dim jjj(6) As Integer
+        ' the result is stored back as a Double.
+        Dim jjj(6) As Double
         For gh = 1 To 30
             If (Microsoft.VisualBasic.Left(kz(gh), 1)) = "1" Then jjj(1) = jjj(1) + q2(gh)
             If (Microsoft.VisualBasic.Left(kz(gh), 1)) = "2" Then jjj(2) = jjj(2) + q2(gh)
@@ -341,13 +342,13 @@ Partial Public Class Form1
         Next
 
         ' A boat's rank is 1 plus the number of boats with a strictly lower total, so the lowest
-        ' total gets rank 1. Equal totals share a rank. For example, totals 10, 20, 20 give ranks
-        ' 1, 2, 2, and rank 3 is skipped.
+        ' total gets rank 1. Equal totals are ordered by boat number. For example, totals 10, 20,
+        ' 20 give ranks 1, 2, 3.
         For gh = 1 To 6
             jhoz(gh) = 1
 
             For th As Integer = 1 To 6
-                If Val(jjj(gh)) > Val(jjj(th)) Then
+                If Val(jjj(gh)) > Val(jjj(th)) Or (jjj(gh) = jjj(th) And th < gh) Then
                     jhoz(gh) = jhoz(gh) + 1
 
                 End If
@@ -363,8 +364,7 @@ Partial Public Class Form1
             ltu11(gh).Text = ""
         Next
 
-        ' ono is the inverse of jhoz: ono(rank) = boat. A skipped rank leaves its ono entry
-        ' unchanged.
+        ' ono is the inverse of jhoz: ono(rank) = boat. Every rank is filled.
         For gh = 1 To 6
             If jhoz(gh) = 1 Then
                 ono(1) = gh
