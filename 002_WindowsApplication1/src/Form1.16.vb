@@ -93,6 +93,7 @@ Partial Public Class Form1
         Dim opht(9) As Long
 
         Dim StreamReader As New System.IO.StreamReader(txtfilepath, System.Text.Encoding.Default)
+        StreamReader.Close()
         Dim syoub2n(30) As String
         Dim total As String
 
@@ -753,6 +754,7 @@ Partial Public Class Form1
         Dim opht(9) As Long
 
         Dim StreamReader As New System.IO.StreamReader(txtfilepath, System.Text.Encoding.Default)
+        StreamReader.Close()
         Dim syoub2n(30) As String
         Dim total As String
 
