@@ -76,6 +76,7 @@ Partial Public Class Form1
         Dim GAM(12) As String
         Dim GR(9) As Long
         sr = New StreamReader(FIL, Encoding.Default)
+        sr.Close()
         Dim KMA(30) As String
         htin = RichTextBox1.Text
 
