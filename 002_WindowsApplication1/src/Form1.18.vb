@@ -31,8 +31,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        ' With On Error Resume Next, a failed open or write does not stop the loop or the message
-        ' below.
+        ' With On Error Resume Next, a failed open or write does not stop the loop, but the error
+        ' is reported below in place of the success message.
         On Error Resume Next
         Dim a, b, c As String
         Dim fileNo, h As Integer
@@ -66,6 +66,10 @@ Partial Public Class Form1
         FileClose(fileNo)
 
 
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
         MsgBox("データ記録しました!")
 
 
@@ -333,8 +337,7 @@ Partial Public Class Form1
         For maisuu = 1 To 12
             lc(maisuu).Text = rank_suu(maisuu)
             latr(maisuu).Text = rank1(maisuu)
-            ' No zero check here: a race number with no counted records divides by zero.
-            lp(maisuu).Text = Int(rank1(maisuu) / rank_suu(maisuu) * 100)
+            lp(maisuu).Text = Int(rank1(maisuu) / Math.Max(rank_suu(maisuu), 1) * 100)
         Next
 
 
@@ -422,10 +425,9 @@ Partial Public Class Form1
         '===============================
         Dim maisuu As Integer
 
-        ' Counting starts at index 1, so the first record read is left out of every tally. Index
-        ' tohyousu is past the last record read and holds an empty string, which Val reads as 0,
-        ' so the rank test drops it.
-        For maisuu = 1 To tohyousu
+        ' Counting starts at index 0, the first record read. Index tohyousu is past the last
+        ' record read and holds an empty string, which Val reads as 0, so the rank test drops it.
+        For maisuu = 0 To tohyousu
             ' arr3 is the race number from 1 to 12 and picks the slot. A rank of 0 is left out of
             ' both the total and the hit count. Any rank from 1 to 4 counts as a hit here.
             If Val(arr3(maisuu)) = 1 And (Val(rank(maisuu)) <> 0) Then
@@ -576,7 +578,7 @@ Partial Public Class Form1
         '===============================
         '競走別的中率　
         '===============================
-        For maisuu = 1 To tohyousu
+        For maisuu = 0 To tohyousu
             ' This pass uses rank below 4, so only ranks 1 to 3 count as hits, unlike the per-race
             ' tally above, which also counts rank 4.
             If (Val(rank(maisuu)) <> 0) Then
@@ -586,9 +588,9 @@ Partial Public Class Form1
 
                     ' Bands come from Val of the a8 field of each hit record.
                     If Val(jocyu(maisuu)) < 1000 Then n1 = n1 + 1
-                    If Val(jocyu(maisuu)) > 999 And Val(jocyu(maisuu)) < 1501 Then n2 = n2 + 1
-                    If Val(jocyu(maisuu)) > 1499 And Val(jocyu(maisuu)) < 2000 Then n3 = n3 + 1
-                    If Val(jocyu(maisuu)) > 2001 Then n4 = n4 + 1
+                    If Val(jocyu(maisuu)) >= 1000 And Val(jocyu(maisuu)) < 1500 Then n2 = n2 + 1
+                    If Val(jocyu(maisuu)) >= 1500 And Val(jocyu(maisuu)) < 2000 Then n3 = n3 + 1
+                    If Val(jocyu(maisuu)) >= 2000 Then n4 = n4 + 1
 
 
                 End If
@@ -597,10 +599,10 @@ Partial Public Class Form1
         Next
         ' Each band is a share of all rank 1 to 3 hits, not of all records. Worked example: 5 of
         ' 20 hits in the first band shows 25%.
-        Label469.Text = Int(n1 / tohyousu2 * 100) & "%"
-        Label468.Text = Int(n2 / tohyousu2 * 100) & "%"
-        Label467.Text = Int(n3 / tohyousu2 * 100) & "%"
-        Label466.Text = Int(n4 / tohyousu2 * 100) & "%"
+        Label469.Text = Int(n1 / Math.Max(tohyousu2, 1) * 100) & "%"
+        Label468.Text = Int(n2 / Math.Max(tohyousu2, 1) * 100) & "%"
+        Label467.Text = Int(n3 / Math.Max(tohyousu2, 1) * 100) & "%"
+        Label466.Text = Int(n4 / Math.Max(tohyousu2, 1) * 100) & "%"
         ' yomu takes the first four characters of the same selected name, so it runs only once a
         ' file name is selected.
         yomu()
@@ -630,7 +632,7 @@ Partial Public Class Form1
         ' The path is built from File1, so File1 must begin with a backslash and end just before
         ' "sk\".
         ans = "c:" & File1 & "sk\" & mytitle
-        ' Lines are stored from index 1, so the file can hold at most 31 lines.
+        ' Lines are stored from index 1, and dd grows when the file has more than 31 lines.
         Dim dd(31) As String
 
         Dim xx2 As Integer
@@ -650,6 +652,7 @@ Partial Public Class Form1
             str = LineInput(f)
             Trace.WriteLine(str)
             aa = aa + 1
+            If aa > UBound(dd) Then ReDim Preserve dd(aa)
             dd(aa) = str
 
         Loop
@@ -707,6 +710,7 @@ Partial Public Class Form1
         Loop
 
 
+        ListBox8.Items.Clear()
         For nn = 1 To tsv2
             ListBox8.Items.Add(arr(nn))
         Next
