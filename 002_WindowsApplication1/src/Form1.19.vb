@@ -110,7 +110,7 @@ Partial Public Class Form1
         ' tt records marker positions in document order, not by digit, because all six tests run
         ' on each cell. tt has slots 1 to 6; a seventh marker fails on assignment and is skipped
         ' under On Error Resume Next, so only the first six count.
-        For g = 1 To chk2
+        For g = 1 To m11
             If Len(c4(g)) = 1 Then
                 If c4(g) = "1" Then
                     sa = sa + 1
