@@ -95,6 +95,7 @@ Partial Public Class Form1
             ' iS1 = 1 means the list came from rtm.txt, and the odds calls below are skipped for
             ' every race.
             iS1 = 1
+            n = n + 1
         End If
 
         Dim fnn = "固定"
@@ -437,6 +438,7 @@ Partial Public Class Form1
 
 
             iS1 = 1
+            n = n + 1
         End If
         Dim fnn = "固定"
         ProgressBar1.Minimum = 0              'プログレスバーの最小値
