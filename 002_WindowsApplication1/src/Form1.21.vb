@@ -278,7 +278,7 @@ Partial Public Class Form1
         FileOpen(fno1, Filh, OpenMode.Input)
         ' rtm.txt is stored from index 1. s1go.txx below then overwrites from index 0, and i ends
         ' as the line count of s1go.txx, which bounds the loop.
-        Do Until EOF(fno1)
+        Do While System.IO.File.Exists(Filh) AndAlso Not EOF(fno1)
             mat2 = LineInput(fno1)
             i = i + 1
             Trace.WriteLine(mat2)
@@ -290,7 +290,7 @@ Partial Public Class Form1
         Filh = "c:" & File1 & "s1go.txx"
         fno1 = FreeFile()
         FileOpen(fno1, Filh, OpenMode.Input)
-        Do Until EOF(fno1)
+        Do While System.IO.File.Exists(Filh) AndAlso Not EOF(fno1)
             mat2 = LineInput(fno1)
             Trace.WriteLine(mat2)
             s1go(i) = mat2
@@ -357,7 +357,7 @@ Partial Public Class Form1
         Filh = "c:" & File1 & "rtm.txt"
         fno1 = FreeFile()
         FileOpen(fno1, Filh, OpenMode.Input)
-        Do Until EOF(fno1)
+        Do While System.IO.File.Exists(Filh) AndAlso Not EOF(fno1)
             mat2 = LineInput(fno1)
             i = i + 1
             Trace.WriteLine(mat2)
@@ -373,7 +373,7 @@ Partial Public Class Form1
         dtNow = DateTime.Now
         Dim naikan As Date = dtNow.AddHours(0.5)
         jikan2 = naikan.ToString("HH:mm")
-        For m2 = 1 To i - 1
+        For m2 = 1 To i
             Filbc = s1go(m2).Substring(6, 2)
             Filrs = s1go(m2).Substring(10, 2)
             Dim no1 As String = Rsn(Val(Filbc), Val(Filrs))
