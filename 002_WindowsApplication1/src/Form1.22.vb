@@ -79,7 +79,7 @@ Partial Public Class Form1
             FileOpen(fn, upl, OpenMode.Input)
             ' Lines go into hand11 from index 1, so hansu ends as the line count and index 0 stays
             ' empty. hand11 holds indices 0 to 500.
-            Do Until EOF(fn)
+            Do While System.IO.File.Exists(upl) AndAlso Not EOF(fn)
                 handA = LineInput(fn)
                 hansu = hansu + 1
                 Trace.WriteLine(handA)
@@ -102,8 +102,8 @@ Partial Public Class Form1
         hbi = 0
         cnt = 0
 
-        ' The scan stops at hansu - 1, so the last stored line is not examined.
-        For handB = 1 To hansu - 1
+        ' The scan runs to hansu, so the last stored line is examined.
+        For handB = 1 To hansu
 
             kensaku = 2
 
@@ -364,13 +364,15 @@ Partial Public Class Form1
             hnsu = FreeFile()
 
             FileOpen(hnsu, upl, OpenMode.Input)
-            Do Until EOF(hnsu)
+            Do While System.IO.File.Exists(upl) AndAlso Not EOF(hnsu)
                 handA = LineInput(hnsu)
                 hanno += 1
                 Trace.WriteLine(handA)
                 hand10(hanno) = handA
             Loop
             FileClose(hnsu)
+            ' hanno is taken one past the last line, as with the cache.
+            hanno += 1
             k1 = FreeFile()
 
         End If
@@ -611,6 +613,10 @@ Partial Public Class Form1
         End If
 
         Dim SelectIndex As Integer = ListBox4.SelectedIndex
+        If SelectIndex < 0 OrElse ListBox4.Items(SelectIndex).ToString = "該当するレースはありません" Then
+            FileClose(fn)
+            Exit Sub
+        End If
         ' The slices follow the row layout: 0-4 is the time and 10-11 is Filrs.
         Dim kei21 As String = ListBox4.Items(SelectIndex).ToString.Substring(0, 5)
         Dim kei6 As String = ListBox4.Items(SelectIndex).ToString.Substring(5, 4)
