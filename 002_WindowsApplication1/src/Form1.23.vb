@@ -11,6 +11,7 @@ Partial Public Class Form1
         Dim bc2 As String
         ' The stamp comes from the dtNow field, not from the current clock.
         dtNow = Me.dtNow.ToString("yyMMdd")
+        If Me.ListBox4.SelectedIndex < 0 Then Exit Sub
         ii = FreeFile()
         fname = "c:\mkt\fil\demeA.csv"
         If Directory.Exists(fname) Then
@@ -58,6 +59,7 @@ Partial Public Class Form1
         ' WriteLine ends the row, adding one extra empty quoted field.
         WriteLine(ii, "")
         FileClose(ii)
+        If Err.Number <> 0 Then Exit Sub
         MsgBox("記録しました")
 
     End Sub
@@ -75,8 +77,11 @@ Partial Public Class Form1
         ' Append mode creates the file if it is missing and adds one line per call, even if the
         ' same race is already in the file.
         FileOpen(i, fname, OpenMode.Append)
-        PrintLine(i, Me.ListBox4.Items.Item(id))
-        FileClose(i)
+        Try
+            PrintLine(i, Me.ListBox4.Items.Item(id))
+        Finally
+            FileClose(i)
+        End Try
 
     End Sub
 
@@ -166,7 +171,7 @@ Partial Public Class Form1
         ff = FreeFile()
 
         FileOpen(ff, file, OpenMode.Input)
-        Do Until EOF(ff)
+        Do While System.IO.File.Exists(file) AndAlso Not EOF(ff)
             ss = LineInput(ff)
             Trace.WriteLine(ss)
             ot(i2) = ss
@@ -300,7 +305,7 @@ Partial Public Class Form1
                 hato3 = ""
                 renban3 = ""
 
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
                     If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
 
