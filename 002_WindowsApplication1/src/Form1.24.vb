@@ -36,8 +36,9 @@ Partial Public Class Form1
         cl8 = 0
         filnm1 = "c:" & "" & File1 & "s1go.txx"
         fl1 = FreeFile()
+        Err.Clear()
         FileOpen(fl1, filnm1, OpenMode.Input)
-        Do Until EOF(fl1)
+        Do Until Err.Number <> 0 OrElse EOF(fl1)
 
             M = LineInput(fl1)
             Trace.WriteLine(M)
@@ -206,7 +207,7 @@ Partial Public Class Form1
                 ' All conditions test boat 1 only. lts(1) must also be highlighted yellow by 色カラー.
                 If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
 
-                    If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                    If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 
                             ' Results are fetched only for races whose start time has passed.
@@ -358,9 +359,9 @@ Partial Public Class Form1
         Dim b(6) As Integer
         Dim fnh As Integer
         Dim tsp As Integer
-        ' This branch depends on boat 1's current width. Once a computed width exceeds 500, later
-        ' calls subtract 300.
-        If lgg(1).Width > 500 Then
+        ' This branch depends on boat 1's computed width. When it exceeds 500, every bar is
+        ' drawn 300 narrower.
+        If (60 - (Val(lhstim(1).Text.Substring(2, 4)))) * 20 + 100 > 500 Then
 
             For i = 1 To 6
 
@@ -555,8 +556,9 @@ Partial Public Class Form1
 
             filnm1 = "c:" & "" & File1 & "rtm.txt"
             fl1 = FreeFile()
+            Err.Clear()
             FileOpen(fl1, filnm1, OpenMode.Input)
-            Do Until EOF(fl1)
+            Do Until Err.Number <> 0 OrElse EOF(fl1)
 
                 ' Lines are stored from index 1 here, unlike the reads in Button38_Click.
                 M = LineInput(fl1)
@@ -575,7 +577,7 @@ Partial Public Class Form1
         ProgressBar1.Maximum = ll1
         ProgressBar1.Value = 0
 
-        For ic2 = 1 To ll1 - 1
+        For ic2 = 1 To ll1
 
             Filbc = bt(ic2).Substring(6, 2)
             Filrs = bt(ic2).Substring(10, 2)
