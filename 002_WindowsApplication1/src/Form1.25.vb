@@ -65,7 +65,7 @@ Partial Public Class Form1
             Fn = "c:" & File1 & "rtm.txt"
             FileNum = FreeFile()
             FileOpen(FileNum, Fn, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
-            Do While Not EOF(FileNum)
+            Do While File.Exists(Fn) AndAlso Not EOF(FileNum)
                 buf = LineInput(FileNum)
                 ' Lines are stored from day(1); after the loop, j equals the number of lines read.
                 j = j + 1
@@ -79,8 +79,8 @@ Partial Public Class Form1
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = j
         ProgressBar1.Value = 0
-        ' Runs over day(1) to day(j-1), so day(j), the last line read, is not listed.
-        For no = 1 To j - 1
+        ' Runs over day(1) to day(j), so every line read is listed.
+        For no = 1 To j
             ' Fixed schedule layout: time "HH:mm" in chars 0-4, code in 6-7, race number in 10-11.
             ' For example, a line starting "10:35 " gives rs = "1035".
             Filbc = day(no).Substring(6, 2)
@@ -124,6 +124,7 @@ Partial Public Class Form1
             ' depend on this prefix.
             ListBox4.Items.Add(day(no).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & syoub & " " & syoub2 & " " & syoub0.PadLeft(4) & ozuno1.PadLeft(4))
             K = K + 1
+            s = s + 1
             ProgressBar1.Value = no
         Next
         ProgressBar1.Minimum = 0
@@ -182,6 +183,7 @@ Partial Public Class Form1
 
         End If
         i = ListBox4.SelectedIndex
+        If i < 0 Then FileClose(FileNum) : Exit Sub
         ' Fixed offsets into the selected row. Changing the row format built in レース場別 or
         ' Button22_Click_1 shifts every field written here.
         bc = ListBox4.Items(i).ToString.Substring(0, 5)
@@ -372,7 +374,7 @@ Partial Public Class Form1
             FileNum = FreeFile()
             FileOpen(FileNum, Fn, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
 
-            Do While Not EOF(FileNum)
+            Do While File.Exists(Fn) AndAlso Not EOF(FileNum)
                 buf = LineInput(FileNum)
                 A = A + 1
                 Trace.WriteLine(buf)
@@ -482,9 +484,9 @@ Partial Public Class Form1
                     Else
                         ListBox4.Items.Add(day(j).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & aan & renban2.PadLeft(7) & renban3.PadLeft(8))
                     End If
-                    ' ren2n is a string compared with numbers through VB conversion. Only
-                    ' popularity 1 to 3 adds to the payout sums.
-                    If ren2n <= 3 And ren2n >= 1 Then
+                    ' ren2n is a string, read through Val, so an empty one (no result yet) counts as
+                    ' 0. Only popularity 1 to 3 adds to the payout sums.
+                    If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                         test = Len(ren2h)
                         ' Drops the last character of ren2h; for example, a five-character ren2h
                         ' leaves its first four for Val.
