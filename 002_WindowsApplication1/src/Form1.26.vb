@@ -151,7 +151,7 @@ Partial Public Class Form1
         G = 0
         f = 0
 
-        For inx = 1 To cnt - 1
+        For inx = 1 To cnt - 1 + fff
             ' kensaku is 2 while one race is processed and returns to 0 once its list line is
             ' added.
             kensaku = 2
@@ -507,7 +507,7 @@ nextx:
         G = 0
         f = 0
 
-        For inx = 1 To cnt - 1
+        For inx = 1 To cnt - 1 + fff
             kensaku = 2
             Filbc = CNYU1(inx).Substring(6, 2)
             Filrs = CNYU1(inx).Substring(10, 2)
@@ -578,7 +578,7 @@ nextx:
                 If (0 <= syoub.IndexOf("1")) And (0 <= syoub.IndexOf("3")) Then
                     ozuno1 = "*--"
                 End If
-                If (0 <= syoub2.IndexOf("3")) And (0 <= syoub.IndexOf("2")) Then
+                If (0 <= syoub2.IndexOf("3")) And (0 <= syoub2.IndexOf("1")) Then
                     ozuno1 = "***"
                 End If
 
