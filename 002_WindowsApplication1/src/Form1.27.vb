@@ -125,9 +125,10 @@ Partial Public Class Form1
             Fn1 = "c:" & File1 & "rtm.txt"
             FFn = FreeFile()
 
+            Err.Clear()
             FileOpen(FFn, Fn1, OpenMode.Input)
 
-            While Not EOF(FFn)
+            While Err.Number = 0 AndAlso Not EOF(FFn)
                 no0 = LineInput(FFn)
                 i = i + 1
                 Trace.WriteLine(no0)
@@ -153,7 +154,7 @@ Partial Public Class Form1
 
         b = 0
         seisuu = 0
-        For ba = 1 To i - 1
+        For ba = 1 To i - 1 + gyou
             kensaku = 2
 
 
@@ -233,7 +234,7 @@ Partial Public Class Form1
                 hato3 = ""
                 renban3 = ""
                 If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
-                    If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                    If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
                             ' Races not yet run are still listed, with feb left as "－" and empty
                             ' result fields.
@@ -273,7 +274,7 @@ Partial Public Class Form1
                                 ' Only two-place ranks 1 to 3 are tallied. The last character of
                                 ' each payout string is dropped before Val, e.g. a five-character
                                 ' ren2h contributes its first four.
-                                If ren2n <= 3 And ren2n >= 1 Then
+                                If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                                     Dim amet As String = Len(ren2h)
                                     amet = ren2h.Substring(0, amet - 1)
                                     jsum = jsum + Val(amet)
@@ -509,9 +510,10 @@ Partial Public Class Form1
             Fn1 = "c:" & File1 & "rtm.txt"
             FFn = FreeFile()
 
+            Err.Clear()
             FileOpen(FFn, Fn1, OpenMode.Input)
 
-            While Not EOF(FFn)
+            While Err.Number = 0 AndAlso Not EOF(FFn)
                 no0 = LineInput(FFn)
                 i = i + 1
                 Trace.WriteLine(no0)
@@ -543,7 +545,7 @@ Partial Public Class Form1
         b = 0
         seisuu = 0
         ' Same column layout and same skip of slot 0 as the other search.
-        For rr = 1 To i - 1
+        For rr = 1 To i - 1 + gyou
             kensaku = 2
 
             Filbc = readline1(rr).Substring(6, 2)
