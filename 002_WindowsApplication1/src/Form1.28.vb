@@ -355,7 +355,7 @@ Loopb:
                         Label73.Text = kaku1
                         Label188.Text = kaku2
                         Label74.Text = kaku3
-                        Label373.Text = renban
+                        Label373.Text = kaku4
                         ' A two-character renban2 marks the race as called off; it is listed with
                         ' 中止 and without odds or payout columns.
                         If Len(renban2) = 2 Then
