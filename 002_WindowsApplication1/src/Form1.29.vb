@@ -19,7 +19,7 @@ Partial Public Class Form1
         Panel19.Visible = False
         Panel27.Visible = True
         ' From here on, a statement that throws is skipped and the next one runs. A label text
-        ' that is too short leaves that array slot unchanged, and the build carries on.
+        ' that is too short is padded with spaces to its column width, and the build carries on.
         On Error Resume Next
         Panel27.Visible = True
         Panel27.Left = 5
@@ -62,9 +62,9 @@ Partial Public Class Form1
                 ' The four characters starting at position 2 of the racer line are the racer code.
                 cod(s) = t(a + 4 + n).Substring(2, 4)
                 dna(s) = lna(n).Text
-                dsu1(s) = (lsu(n).Text).Substring(0, 4)
-                dsu2(s) = (lssu(n).Text).Substring(0, 4)
-                dsu3(s) = (lts(n).Text).Substring(0, 4)
+                dsu1(s) = LSet(lsu(n).Text, 4)
+                dsu2(s) = LSet(lssu(n).Text, 4)
+                dsu3(s) = LSet(lts(n).Text, 4)
                 dmo(s) = lmo(n).Text
                 dfn(s) = lfn(n).Text
                 dst(s) = lhst1(n).Text
@@ -165,7 +165,7 @@ Partial Public Class Form1
             ' then fixed-width fields each followed by one space. Changing any field width or
             ' padding above shifts every later offset.
             cod(s) = ListBox19.Items(a).ToString.Substring(0, 4)
-            dna(s) = ListBox19.Items(a).ToString.Substring(5, 6)
+            dna(s) = ListBox19.Items(a).ToString.Substring(5, 7)
             dkyu(s) = ListBox19.Items(a).ToString.Substring(12, 2)
             dsu1(s) = ListBox19.Items(a).ToString.Substring(15, 4)
             dsu2(s) = ListBox19.Items(a).ToString.Substring(20, 4)
@@ -430,7 +430,7 @@ Partial Public Class Form1
         ' The upper limit is fixed when the loop starts, so reusing a as the counter still stops
         ' at the row count.
         For a = 1 To a
-            ListBox19.Items.Add(cod(a) & " " & LSet(dna(a), 7) & dkyu(a) & " " & dsu1(a) & " " & dsu2(a) & " " & dsu3(a) & " " & dmo(a) & " " & dfn(a) & " " & dst(a) & " " & dcst(a) & " " & dhtn(a) & " " & dhtm(a) & " " & dse(a) & " " & dhy(a))
+            ListBox19.Items.Add(cod(a) & " " & LSet(dna(a), 7) & dkyu(a) & " " & dsu1(a) & " " & dsu2(a) & " " & dsu3(a) & " " & dmo(a) & " " & dfn(a) & " " & dst(a) & " " & dcst(a) & " " & dhtn(a) & " " & dhtm(a) & " " & dse(a))
         Next
 
     End Sub
