@@ -439,9 +439,14 @@ Partial Public Class Form1
         End If
         ' The race number is zero-padded to two digits, so "5" requests ON05.html.
         If Len(kaup) = 1 Then kaup = "0" & kaup
-        ' This runs synchronously on the UI thread. If it fails, the error is skipped and whatever
-        ' kt.txt already holds gets parsed.
+        ' This runs synchronously on the UI thread. If it fails, nothing is parsed and the labels
+        ' stay as they are.
+        Err.Clear()
         wb.DownloadFile("http://www.mbrace.or.jp/od/O/" & syp & "/" & "ON" & kaup & ".html", "c:" & File1 & "kt.txt")
+        If Err.Number <> 0 Then
+            wb.Dispose()
+            Exit Sub
+        End If
         wb.Dispose()
         filename = "c:" & File1 & "kt.txt"
 
@@ -532,7 +537,7 @@ Partial Public Class Form1
                                 For k = 1 To 10
                                     If b1(idd1).Substring(k - 1, 6) = "ﾊ｣｡｡ｾ｡" Then
                                         wn11 = idd1
-                                        hnj = 1
+                                        bzk = 1
                                         Exit For
                                     End If
                                 Next k
@@ -627,6 +632,7 @@ Partial Public Class Form1
             End If
         Next k
 
+        bf1 = Len(b1(idb2 + 3))
         For k = 1 To bf1
             If b1(idb2 + 3).Substring(k, 6) = "ﾈﾖｿﾍｵ､" Then
                 bf4 = k
