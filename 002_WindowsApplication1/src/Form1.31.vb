@@ -182,8 +182,9 @@ Partial Public Class Form1
             newdata = 0
             fname = "c:" & File1 & "s2go.txx"
             fnIn = FreeFile()
+            Err.Clear()
             FileOpen(fnIn, fname, OpenMode.Input)
-            Do While Not EOF(fnIn)
+            Do While Err.Number = 0 AndAlso Not EOF(fnIn)
                 gyo = LineInput(fnIn)
                 Trace.WriteLine(gyo)
                 rec(lineCnt) = gyo
@@ -201,7 +202,12 @@ Partial Public Class Form1
             lineCnt = 0
             fname = "c:" & File1 & "rtm.txt"
             fnIn = FreeFile()
+            Err.Clear()
             FileOpen(fnIn, fname, OpenMode.Input)
+            If Err.Number <> 0 Then
+                System.Windows.Forms.Cursor.Current = Cursors.Default
+                Exit Sub
+            End If
             Do While Not EOF(fnIn)
                 gyo = LineInput(fnIn)
                 lineCnt = lineCnt + 1
@@ -226,7 +232,7 @@ Partial Public Class Form1
         Dim ato2 As DateTime = DateTime.Now.AddHours(2)
         jikan2 = ato2.ToString("HH:mm")
         ' rec(0) is the date line, so races start at index 1.
-        For ix = 1 To lineCnt - 1
+        For ix = 1 To lineCnt - 1 + newdata
             kensaku = 2
             ' Race lines share one layout: "HH:mm" at 0-4, the two-character Filbc at 6-7 and
             ' Filrs at 10-11. For example, "09:15 03# 07" gives raceHm "0915", Filbc "03" and
