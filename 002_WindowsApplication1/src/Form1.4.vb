@@ -176,6 +176,7 @@ Partial Public Class Form1
                 End If
             Next
         End If
+        rsfs.Close()
     End Sub
     Public Sub 早見2()
         On Error Resume Next
