@@ -59,7 +59,7 @@ Partial Public Class Form1
             cot = cot + 1
             Trace.WriteLine(vts)
             autx(cot) = vts
-            If Len(autx(cot)) >= 5 Then
+            If Len(autx(cot)) >= 6 Then
                 ' A "KBGN" marker at column 2 opens a venue block, and the first two characters
                 ' become the venue code in st(e). dtu restarts at 1, so school(e, n) holds the
                 ' block's nth line, with the marker line itself at index 1.
@@ -72,7 +72,7 @@ Partial Public Class Form1
                     am = 2
                 End If
             End If
-            If Len(autx(cot)) >= 5 Then
+            If Len(autx(cot)) >= 6 Then
                 ' xo is cleared here, before the store below, so the "KEND" line itself is never
                 ' kept in school.
                 If autx(cot).Substring(2, 4) = "KEND" Then
@@ -85,7 +85,7 @@ Partial Public Class Form1
             If xo = 1 Then
                 school(e, dtu) = autx(cot)
 
-                If Len(autx(cot)) >= 3 Then
+                If Len(autx(cot)) >= 5 Then
                     If autx(cot).Substring(2, 3) = " 1R" Then
                         new1(e, 1) = dtu
                     End If
@@ -132,7 +132,7 @@ Partial Public Class Form1
 
         A12 = 0
         Form2.ProgressBar1.Minimum = 0
-        Form2.ProgressBar1.Maximum = 10
+        Form2.ProgressBar1.Maximum = e
 
 
         Form2.ProgressBar1.Value = 0
@@ -168,7 +168,7 @@ Partial Public Class Form1
                     ww = ""
                     ' ww and vt1 are only set when both comparisons hold. Otherwise ww stays
                     ' empty, the path has no subfolder, and vt1 keeps its earlier value.
-                    If departcode(r) > "100" And departcode(r) > "10000" Then
+                    If Val(departcode(r)) > 100 And Val(departcode(r)) < 10000 Then
                         If departcode(r) < "1000" Then
                             ww = "1000"
                         End If
@@ -187,7 +187,7 @@ Partial Public Class Form1
                         If departcode(r) >= "5000" And departcode(r) < "6000" Then
                             ww = "5000"
                         End If
-                        If departcode(r) >= "7000" Then
+                        If departcode(r) >= "6000" Then
                             ww = "6000"
                         End If
 
