@@ -360,6 +360,7 @@ Partial Public Class Form1
         Dim num(9) As Long
 
         Dim sr As New IO.StreamReader(Filekt, System.Text.Encoding.Default)
+        sr.Close()
         ' Parsing reads RichTextBox1's text, not the browser's document.
         Dim str As String = RichTextBox1.Text
         Dim rpt As Integer = 0
@@ -513,24 +514,28 @@ Partial Public Class Form1
                 Dim se As Long
                 ' Only races whose text contains "進入" are listed.
                 se = t(mot).IndexOf("進入")
-                If se > 0 Then
+                If se >= 0 Then
                     ' The race number is zero-padded to two characters so that it matches the
                     ' rtm.txt field, for example 7 becomes "07".
                     If Val(mok) < 10 Then
                         mok = "0" & mok
                     End If
+                    vtu = ""
                     For s3 = 1 To kaisuu3
                         If Frt(s3).Substring(6, 2) = rensyou And Frt(s3).Substring(10, 2) = mok Then
                             ' If several rtm.txt lines match, the last one wins.
                             vtu = Frt(s3).Substring(0, 5)
                         End If
                     Next
-                    nusu = nusu + 1
-                    sime = sime + 1
-                    ' The layout is "HH:mm VV# RR" followed by the text. The time is in characters
-                    ' 0-4, the venue in 6-7 and the race in 10-11, which the substrings below rely
-                    ' on. FileData1 holds up to 20 entries.
-                    FileData1(sime) = vtu & " " & rensyou & "# " & mok & "　" & t(mot)
+                    If vtu <> "" Then
+                        nusu = nusu + 1
+                        sime = sime + 1
+                        If sime > UBound(FileData1) Then ReDim Preserve FileData1(sime)
+                        ' The layout is "HH:mm VV# RR" followed by the text. The time is in
+                        ' characters 0-4, the venue in 6-7 and the race in 10-11, which the
+                        ' substrings below rely on. FileData1 grows as entries are added.
+                        FileData1(sime) = vtu & " " & rensyou & "# " & mok & "　" & t(mot)
+                    End If
 
                 End If
             Next
