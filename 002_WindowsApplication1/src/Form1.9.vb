@@ -314,8 +314,8 @@ Partial Public Class Form1
         ryomu = 0
     End Sub
     Public Sub レース結果4()
-        ' Because of this statement, a failed download, read or Substring moves on to the next
-        ' statement instead of leaving the sub, so a missing race can leave stale or empty output.
+        ' Because of this statement, a failed Substring moves on to the next statement instead of
+        ' leaving the sub; a failed download or read is checked through Err and leaves the sub.
         On Error Resume Next
         Dim Ashi As Integer
         Dim Koui As Integer, kaisu As Long
@@ -336,7 +336,7 @@ Partial Public Class Form1
         Dim ar, ab, aaa As String
         Dim itir() As Integer
         Dim tyo6, tyo7, tyo8 As Integer
-        Dim tyo9 As Integer, tyo66 As Integer, tyo10 As Integer, tyo11 As Integer, iti As Integer
+        Dim tyo9 As Integer, tyo66 As Integer, tyo10 As Integer, tyo11 As Integer, iti As Integer, tyo12 As Integer
         Dim mit() As String, reco2() As String, kossu() As String
         Dim L1 As Integer
         Dim wb As New System.Net.WebClient
@@ -353,13 +353,19 @@ Partial Public Class Form1
         ' The race number goes into the URL as two digits, for example 7 becomes "07".
         If Len(kabe) = 3 Then kabe = Frs.Substring(1, 2)
         If Len(kabe) = 1 Then kabe = "0" + kabe
+        Err.Clear()
         wb.DownloadFile("http://www.mbrace.or.jp/od/O/" + ss1 + "/ON" + kabe + ".html", "c:" + File1 + "kt.txt")
+        If Err.Number <> 0 Then
+            wb.Dispose()
+            Exit Sub
+        End If
         wb.Dispose()
 
         itiban = "c:" + File1 + "kt.txt"
         sedf = New System.IO.StreamReader(itiban, System.Text.Encoding.Default)
         aaa = sedf.ReadToEnd()
         sedf.Close()
+        If Err.Number <> 0 Then Exit Sub
         fy = New System.IO.FileInfo("C:\mkt\fil\k.txt")
         fy.Delete()
         t0 = 0
@@ -432,12 +438,12 @@ Partial Public Class Form1
                                 If t0 > 10 Then Exit Do
                             Loop
                         End If
-                        If i0 > 500 And tyo5 = 0 Then
+                        If i0 > 500 And tyo12 = 0 Then
                             t0 = 1
                             Do
                                 If mit(i0).Substring(t0 - 1, 6) = "ﾊ｣｡｡ｾ｡" Then
                                     tyo10 = i0
-                                    tyo1 = 1
+                                    tyo12 = 1
                                     Exit Do
                                 End If
                                 t0 = t0 + 1
@@ -450,7 +456,7 @@ Partial Public Class Form1
                     If kaisu < 3000 And tyo4 = 0 And i0 < 10 Then
                         t0 = 1
                         Do
-                            If mit(i0).Substring(t0 - 1, 8) = "･・ｼ･ｹｷ・ﾌ" Then
+                            If Len(mit(i0)) >= t0 + 7 AndAlso mit(i0).Substring(t0 - 1, 8) = "･・ｼ･ｹｷ・ﾌ" Then
                                 ip = i0
                                 tyo4 = 1
                                 Exit Do
