@@ -186,8 +186,8 @@ Partial Public Class Form1
                 renban2h = ""
                 ' Every threshold in this chain applies to the racer in index 1, the inside lane.
                 ' All of them must hold for the race to be listed.
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
-                    If lts(1).Text >= 6 And Val(lfn(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
+                    If Val(lts(1).Text) >= 6 And Val(lfn(1).Text) > 30 Then
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
                             ' The start time is earlier than now, so results exist and the hit
                             ' marks are filled in. atari and atari2 were cleared at the top of the
@@ -275,7 +275,7 @@ Partial Public Class Form1
 
                                 ' Payouts are summed only for ranks 1 to 3. The last character of
                                 ' each payout text is dropped before Val, so "1230X" adds 1230.
-                                If ren2n <= 3 And ren2n >= 1 Then
+                                If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                                     ren1w = Len(renban2h)
                                     ren1w = renban2h.Substring(0, ren1w - 1)
                                     renban = renban + Val(ren1w)
@@ -549,10 +549,10 @@ Partial Public Class Form1
             ren2 = ""
             ren2h = ""
             ren2n = ""
-            If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+            If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
                 ' This test depends on the highlight colour of lts(1), so 色カラー() must run before
                 ' it.
-                If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                     If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
                         ' Compared as numbers here, e.g. 1435 > 1420.
                         If Val(yan) > Val(tx) Then

@@ -205,10 +205,10 @@ Partial Public Class Form1
             hato3 = ""
             renban3 = ""
             ' Index 1 is boat 1. All of these nested tests must pass for the race to be listed.
-            If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+            If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
 
-                If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                     If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 
 
@@ -242,7 +242,7 @@ Partial Public Class Form1
                             renban2.PadLeft(6) & ren2h.PadLeft(7) & ren2n.PadLeft(2) & "'" & _
                             renban3.PadLeft(8) & ren3h.PadLeft(7) & ren3n.PadLeft(3) & "  " & Label936.Text)
                             ' Only races whose rank in ren2n is 1 to 3 add to the payout totals.
-                            If ren2n <= 3 And ren2n >= 1 Then
+                            If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
 
                                 Dim nagasa2 As String
 
@@ -530,9 +530,9 @@ Partial Public Class Form1
             ren3h = ""
             ren3n = ""
             renban2h = ""
-            If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+            If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
-                If lts(1).Text >= 6 And Val(lfn(1).Text) > 30 Then
+                If Val(lts(1).Text) >= 6 And Val(lfn(1).Text) > 30 Then
 
                     If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 
@@ -590,7 +590,7 @@ Partial Public Class Form1
                             ListBox4.Items.Add(aryY1(m).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & syoub & " " & syoub2 & " " & syoub0.PadLeft(4) & ozuno1.PadLeft(4) & "'" & _
                            renban2.PadLeft(6) & ren2h.PadLeft(7) & ren2n.PadLeft(2) & "'" & _
                            renban3.PadLeft(8) & ren3h.PadLeft(7) & ren3n.PadLeft(3) & "  " & Label936.Text)
-                            If ren2n <= 3 And ren2n >= 1 Then
+                            If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
 
                                 Dim nagasa2 As String
 

@@ -164,9 +164,9 @@ Partial Public Class Form1
 
                 ' Index 1 of each label array is lane one. All three nested conditions must hold
                 ' for the race to be listed.
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
-                    If lts(1).Text >= 6 And Val(lfn(1).Text) > 30 Then
+                    If Val(lts(1).Text) >= 6 And Val(lfn(1).Text) > 30 Then
 
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 
@@ -440,11 +440,11 @@ Partial Public Class Form1
                 hato3 = ""
                 renban3 = ""
 
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
                     ' Here the second condition is lts(1) being highlighted yellow, in place of
                     ' the lfn threshold used in Button31_Click.
-                    If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                    If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
 
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 

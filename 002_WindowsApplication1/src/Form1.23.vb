@@ -307,7 +307,7 @@ Partial Public Class Form1
 
                 If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
-                    If lts(1).Text >= 6 And lts(1).BackColor = Color.Yellow Then
+                    If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
 
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
 
@@ -340,7 +340,7 @@ Partial Public Class Form1
                                 ' Only popularity ranks 1 to 3 are summed. ii7 is the overall
                                 ' total, and ii8, ii9 and ii10 are the totals for ranks 1, 2 and
                                 ' 3.
-                                If ren2n <= 3 And ren2n >= 1 Then
+                                If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                                     ' The last character of the payout text is dropped before Val.
                                     ' For example, a five-character ren2h keeps its first four
                                     ' characters.

@@ -205,7 +205,7 @@ Partial Public Class Form1
                 hato3 = ""
                 renban3 = ""
                 ' All conditions test boat 1 only. lts(1) must also be highlighted yellow by 色カラー.
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
                     If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
@@ -244,7 +244,7 @@ Partial Public Class Form1
                                 ' Payouts are totalled only when ren2n is 1 to 3. m9 and m17 hold
                                 ' the overall two- and three-place totals, and m10/m11/m16 and
                                 ' m18/m19/m20 split them by ren2n.
-                                If ren2n <= 3 And ren2n >= 1 Then
+                                If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                                     aa1 = Len(ren2h)
                                     ' The last character of the payout text is dropped before Val,
                                     ' e.g. "1230x" adds 1230.

@@ -300,7 +300,7 @@ Partial Public Class Form1
 
                 ListBox4.Items.Add(CNYU1(inx).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & renban3.PadLeft(5) & ren3h.PadLeft(10) & ren3n.PadLeft(3))
 
-                If ren2n <= 3 And ren2n >= 1 Then
+                If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
 
                     '合計算出
                     lin2 = Len(ren2h)
@@ -617,7 +617,7 @@ nextx:
 
                     ListBox4.Items.Add(CNYU1(inx).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & syoub & " " & syoub2 & " " & syoub0.PadLeft(4) & ozuno1.PadLeft(4) & "'" & renban2.PadLeft(6) & ren2h.PadLeft(7) & ren2n.PadLeft(2) & "'" & renban3.PadLeft(8) & ren3h.PadLeft(7) & ren3n.PadLeft(3) & "  " & Label936.Text)
 
-                    If ren2n <= 3 And ren2n >= 1 Then
+                    If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
 
                         '合計算出
                         lin2 = Len(ren2h)

@@ -233,7 +233,7 @@ Partial Public Class Form1
 
                 hato3 = ""
                 renban3 = ""
-                If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+                If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
                     If Val(lts(1).Text) >= 6 And lts(1).BackColor = Color.Yellow Then
                         If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
                             ' Races not yet run are still listed, with feb left as "－" and empty
@@ -648,7 +648,7 @@ Partial Public Class Form1
                 Else
                     ListBox4.Items.Add(readline1(rr).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(Fbs) & syoub & " " & syoub2 & " " & syoub0.PadLeft(4) & ozuno1.PadLeft(4) & "'" & renban2.PadLeft(6) & ren2h.PadLeft(7) & ren2n.PadLeft(2) & "'" & renban3.PadLeft(8) & ren3h.PadLeft(7) & ren3n.PadLeft(3) & "  " & Label936.Text)
 
-                    If ren2n <= 3 And ren2n >= 1 Then
+                    If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                         Dim amet As String = Len(ren2h)
                         amet = ren2h.Substring(0, amet - 1)
                         jsum = jsum + Val(amet)

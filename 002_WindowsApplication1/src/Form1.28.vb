@@ -278,7 +278,7 @@ Loopb:
 
             ' The screen is on lane one (index 1); all three nested conditions must hold for the
             ' race to be listed and counted.
-            If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+            If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
 
 
                 If CDbl(lts(1).Text) >= 6 And VAL(lfn(1).Text) > 30 Then
@@ -373,7 +373,7 @@ Loopb:
                             Else
                                 ListBox4.Items.Add(rt2(ri).Substring(0, 5) & " " & Filbc & "# " & Filrs & nitx(CInt(Fbs)) & jal & renban3.PadLeft(5) & ren3h.PadLeft(10) & ren3n.PadLeft(3))
                             End If
-                            If ren2n <= 3 And ren2n >= 1 Then
+                            If Val(ren2n) <= 3 And Val(ren2n) >= 1 Then
                                 ' The last character is dropped before Val, so "1230X" adds 1230.
                                 ' With an empty value the Substring call fails, renl keeps "0" and
                                 ' nothing is added.

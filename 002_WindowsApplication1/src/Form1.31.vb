@@ -281,7 +281,7 @@ Partial Public Class Form1
             renban2h = ""
             ' lsu(1) is compared as text, so "6.45" passes and "5.98" fails; the other checks go
             ' through Val or CDbl. All six figures are taken from boat 1 (index 1).
-            If lsu(1).Text >= "6.00" And Val(lmo(1).Text) > 30 Then
+            If Val(lsu(1).Text) >= 6 And Val(lmo(1).Text) > 30 Then
                 If CDbl(lts(1).Text) >= 6 And Val(lfn(1).Text) > 30 Then
                     If Val(lhst1(1).Text) <= 18 And Val(lhst2(1).Text) <= 18 Then
                         ' Both times are zero-padded "HHmm" text, so text order equals clock
