@@ -102,7 +102,7 @@ Partial Public Class Form1
             FN2 = FreeFile()
             FileOpen(FN2, FN1, OpenMode.Input)
 
-            Do While Not EOF(FN2)
+            Do While IO.File.Exists(FN1) AndAlso Not EOF(FN2)
                 LINE1 = LineInput(FN2)
 
                 rr = rr + 1
@@ -490,7 +490,7 @@ Partial Public Class Form1
             FN2 = FreeFile()
             FileOpen(FN2, FN1, OpenMode.Input)
 
-            Do While Not EOF(FN2)
+            Do While IO.File.Exists(FN1) AndAlso Not EOF(FN2)
                 LINE1 = LineInput(FN2)
 
                 rr = rr + 1

@@ -79,7 +79,7 @@ Partial Public Class Form1
 
             i = FreeFile()
             FileOpen(i, accessRdatX, OpenMode.Input)
-            Do Until EOF(i)
+            Do While IO.File.Exists(accessRdatX) AndAlso Not EOF(i)
                 ' n is incremented before storing, so race lines start at index 1, matching the
                 ' loop below.
                 Dim txts = LineInput(i)
@@ -426,7 +426,7 @@ Partial Public Class Form1
 
             i = FreeFile()
             FileOpen(i, accessRdatX, OpenMode.Input)
-            Do Until EOF(i)
+            Do While IO.File.Exists(accessRdatX) AndAlso Not EOF(i)
                 Dim txts = LineInput(i)
                 n = n + 1
                 Trace.WriteLine(txts)

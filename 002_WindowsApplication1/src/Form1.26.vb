@@ -127,7 +127,7 @@ Partial Public Class Form1
             FileOpen(fs2, ShortFileName3, OpenMode.Input)
 
             '1行づつ読み込む
-            Do Until EOF(fs2)
+            Do While IO.File.Exists(ShortFileName3) AndAlso Not EOF(fs2)
                 '一行読み込む
                 lin1 = LineInput(fs2)
                 cnt = cnt + 1
@@ -484,7 +484,7 @@ nextx:
             FileOpen(fs2, ShortFileName3, OpenMode.Input)
 
             '1行づつ読み込む
-            Do Until EOF(fs2)
+            Do While IO.File.Exists(ShortFileName3) AndAlso Not EOF(fs2)
                 '一行読み込む
                 lin1 = LineInput(fs2)
                 cnt = cnt + 1

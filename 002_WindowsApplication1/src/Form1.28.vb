@@ -137,7 +137,7 @@ Loopa:
             FileOpen(d2, do1, OpenMode.Input)
 Loopb:
 
-            If EOF(d2) = False Then
+            If IO.File.Exists(do1) AndAlso EOF(d2) = False Then
                 ier = LineInput(d2)
                 ' The counter advances before storing, so rtm.txt lines start at index 1, the same
                 ' slot the cached list uses after its date line at index 0.
