@@ -33,14 +33,14 @@ Partial Public Class Form1
             code = t(gyo + 4 + i).Substring(2, 4)
             ' 成績書く's folder rule, word for word, so that both name the same file.
             ww = ""
-            If code > "100" And code > "10000" Then
+            If Val(code) > 100 And Val(code) < 10000 Then
                 If code < "1000" Then ww = "1000"
                 If code >= "1000" And code < "2000" Then ww = "1000"
                 If code >= "2000" And code < "3000" Then ww = "2000"
                 If code >= "3000" And code < "4000" Then ww = "3000"
                 If code >= "4000" And code < "5000" Then ww = "4000"
                 If code >= "5000" And code < "6000" Then ww = "5000"
-                If code >= "7000" Then ww = "6000"
+                If code >= "6000" Then ww = "6000"
             End If
             Dim fs As String = "c:" & File3 & ww & "\" & code & ".txt"
             If Len(code) <> 4 Or File.Exists(fs) = False Then Continue For
