@@ -605,12 +605,12 @@ Partial Public Class Form1
 
 
         ' Rank is 1 plus the number of boats with a strictly lower average, so the cheapest boat
-        ' is rank 1. Equal averages share a rank: averages of 20, 35, 35, 50, 60, 70 give ranks 1,
-        ' 2, 2, 4, 5, 6. Rank 3 is then never set and ono(3) keeps its earlier value.
+        ' is rank 1. Equal averages are ordered by boat number: averages of 20, 35, 35, 50, 60, 70
+        ' give ranks 1, 2, 3, 4, 5, 6, so every ono entry is set.
         For z = 1 To 6
             jhoz(z) = 1
             For x = 1 To 6
-                If Val(lnimk(z)) > Val(lnimk(x)) Then jhoz(z) = jhoz(z) + 1
+                If Val(lnimk(z)) > Val(lnimk(x)) Or (Val(lnimk(z)) = Val(lnimk(x)) And x < z) Then jhoz(z) = jhoz(z) + 1
 
             Next x
         Next z
