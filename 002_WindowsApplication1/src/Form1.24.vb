@@ -413,7 +413,7 @@ Partial Public Class Form1
         Dim b(6) As Integer
         Dim fnh As Integer
         Dim tsp As Integer
-        If lgg(1).Width > 500 Then
+        If (60 - (Val(lhstim(1).Text.Substring(2, 4)))) * 20 + 100 > 500 Then
 
             For i = 1 To 6
 
