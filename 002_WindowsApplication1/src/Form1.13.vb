@@ -136,7 +136,7 @@ Partial Public Class Form1
         For i = 1 To 6
             R4(i) = 1
             For ii = 1 To 6
-                If lhtj(i).Text > lhtj(ii).Text Then
+                If lhtj(i).Text > lhtj(ii).Text And lhtj(ii).Text <> "" Then
                     R4(i) = R4(i) + 1
                 End If
             Next ii
@@ -260,7 +260,7 @@ Partial Public Class Form1
             For ii = 1 To 6
                 ' This is a text comparison where the largest string ranks first, so values must
                 ' have equal width for the order to match their numeric order.
-                If lts(i).Text < lts(ii).Text Then
+                If Val(lts(i).Text) < Val(lts(ii).Text) Then
                     R4(i) = R4(i) + 1
                 End If
             Next ii
@@ -572,7 +572,7 @@ Partial Public Class Form1
         ' The summary below runs only when Filpas holds exactly this value.
         If Filpas = "x9999ppx" Then
             ' Ri is declared here, so its counts start at zero on each call.
-            Dim Ri(6), AR, BR, CR As Integer
+            Dim Ri(6), AR, BR, CR, n5, n34, s34, s12 As Integer
 
             ' Ri(i) counts the A or B grades a racer holds across the ten ltu labels, giving a
             ' range of 0 to 10; "C" and "c" do not count.
@@ -612,9 +612,22 @@ Partial Public Class Form1
             AR = 0
             BR = 0
             CR = 0
+            n5 = 0
+            n34 = 0
+            For i = 1 To 6
+                If Ri(i) >= 5 And n5 < 3 Then
+                    n5 = n5 + 1
+                End If
+                If Ri(i) = 4 Or Ri(i) = 3 Then
+                    n34 = n34 + 1
+                End If
+            Next
+            s34 = Math.Max(2, n5)
+            s12 = Math.Max(4, s34 + n34)
             ' Racers with five or more A/B grades fill ltu12(1) to ltu12(3), and at most three are
             ' taken. Racers with 3 or 4 are written from ltu12(3) on, and racers with 1 or 2 from
-            ' ltu12(5) on, in racer order. A racer with 0 gets no slot.
+            ' ltu12(5) on, in racer order, each group after the slots used above it. A racer with
+            ' 0 gets no slot.
             For i = 1 To 6
                 If AR < 3 Then
                     If Ri(i) >= 5 Then
@@ -626,12 +639,12 @@ Partial Public Class Form1
                 If Ri(i) = 4 Or Ri(i) = 3 Then
                     If Ri(i) = 3 Or Ri(i) = 4 Then
                         BR = BR + 1
-                        ltu12(BR + 2).Text = CStr(i)
+                        ltu12(s34 + BR).Text = CStr(i)
                     End If
 
 
                     If BR = 1 Then
-                        ltu12(BR + 2).Text = CStr(i)
+                        ltu12(s34 + BR).Text = CStr(i)
                     End If
                     If BR = 2 Then
 
@@ -640,7 +653,7 @@ Partial Public Class Form1
                 If Ri(i) = 1 Or Ri(i) = 2 Then
                     If Ri(i) = 2 Or Ri(i) = 1 Then
                         CR = CR + 1
-                        ltu12(CR + 4).Text = CStr(i)
+                        ltu12(s12 + CR).Text = CStr(i)
                     End If
                 End If
             Next
