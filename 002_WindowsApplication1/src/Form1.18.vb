@@ -620,7 +620,7 @@ Partial Public Class Form1
         Dim f2 As String
 
         f2 = DateTime.Now.ToString("yyMMdd")
-        m_ts = WeekdayName(Weekday(Now, FirstDayOfWeek.Sunday))
+        m_ts = WeekdayName(Weekday(Now, FirstDayOfWeek.Sunday), , FirstDayOfWeek.Sunday)
         ans = ""
         ListBox9.Items.Clear()
         ' Needs a name of at least four characters; the companion text file is named by those four
