@@ -45,6 +45,7 @@ Public Class LauncherTests
         Assert.That(up.Length, [Is].EqualTo(1))
         Assert.That(Path.GetFileName(up(0)), Does.StartWith("Bken3-"))
         Assert.That(File.ReadAllText(up(0)), Does.Contain(Environment.UserName))
+        Assert.That(Has("C:\mkt\fil\rs35.txt"), [Is].False, "the uploaded user file is not left behind")
         Assert.That(File.ReadAllText(Path.Combine(Home, "C:\mkt\fil\vfbken3.txx")), [Is].EqualTo("3.0"))
         Assert.That(File.ReadAllBytes(Path.Combine(Home, "c:\mkt\bken4.exe")), [Is].EqualTo(File.ReadAllBytes(Path.Combine(Home, "setup\bken4.exe"))))
         ' The main program starts in the same folder: its start writes its version file.
@@ -64,7 +65,11 @@ Public Class LauncherTests
         Assert.That(File.ReadAllText(Path.Combine(Home, "c:\mkt\fil\ti.txt")), [Is].EqualTo("bken3"))
 
         Launch("4.01", "old")
-        Assert.That(Has("c:\mkt\bken3.lzh"))
+        Assert.That(Has("c:\mkt\bken3.lzh"), [Is].False, "the archive is removed once unpacked")
+        Assert.That(File.ReadAllBytes(Path.Combine(Home, "c:\mkt\bken4.exe")), [Is].EqualTo(File.ReadAllBytes(Path.Combine(Home, "setup\bken4.exe"))))
+
+        ' Versions compare as numbers: 10.0 is newer than 3.0.
+        Launch("10.0", "old")
         Assert.That(File.ReadAllBytes(Path.Combine(Home, "c:\mkt\bken4.exe")), [Is].EqualTo(File.ReadAllBytes(Path.Combine(Home, "setup\bken4.exe"))))
     End Sub
 End Class

@@ -56,8 +56,12 @@ Public Class WindowTests
         Assert.That(rows.Select(Function(r) r.Substring(0, 4)).Distinct().Count(), [Is].EqualTo(rows.Length))
         f.ListBox19.SelectedIndex = 1
         Assert.That(f.TextBox3.Text, [Is].EqualTo(rows(1)))
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LinkLabel2, {New LinkLabelLinkClickedEventArgs(Nothing)})
+        Dim sortBy As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        sortBy.Invoke(f.LinkLabel2, {New LinkLabelLinkClickedEventArgs(Nothing)})
         Assert.That(f.ListBox19.Items.Count, [Is].EqualTo(rows.Length))
+        ' Another column's sort reorders the same rows and changes none.
+        sortBy.Invoke(f.LinkLabel5, {New LinkLabelLinkClickedEventArgs(Nothing)})
+        Assert.That(f.ListBox19.Items.Cast(Of String)(), [Is].EquivalentTo(rows))
     End Sub
 
     ' M14: panels and toggles.
