@@ -348,7 +348,7 @@ Partial Public Class Form1
             jhoz(gh) = 1
 
             For th As Integer = 1 To 6
-                If Val(jjj(gh)) > Val(jjj(th)) Or (jjj(gh) = jjj(th) And th < gh) Then
+                If jjj(gh) > jjj(th) Or (jjj(gh) = jjj(th) And th < gh) Then
                     jhoz(gh) = jhoz(gh) + 1
 
                 End If
