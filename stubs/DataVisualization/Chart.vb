@@ -1,5 +1,5 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (a renderer, not rebuilt here):
-' only the members the main program's designer files and Form1.19.vb use. It draws nothing;
+' only the members the main program's designer files and Form1.ReportCard.vb use. It draws nothing;
 ' DataBind copies the bound table's columns into each series' points, so what the chart would
 ' show can be read back.
 Imports System.Collections.ObjectModel
