@@ -443,11 +443,8 @@ Partial Public Class Form1
         ' stay as they are.
         Err.Clear()
         wb.DownloadFile("http://www.mbrace.or.jp/od/O/" & syp & "/" & "ON" & kaup & ".html", "c:" & File1 & "kt.txt")
-        If Err.Number <> 0 Then
-            wb.Dispose()
-            Exit Sub
-        End If
         wb.Dispose()
+        If Err.Number <> 0 Then Exit Sub
         filename = "c:" & File1 & "kt.txt"
 
         ' Encoding.Default is the system ANSI code page. The marker strings below are matched

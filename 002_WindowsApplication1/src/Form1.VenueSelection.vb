@@ -355,10 +355,6 @@ Partial Public Class Form1
         If Len(kabe) = 1 Then kabe = "0" + kabe
         Err.Clear()
         wb.DownloadFile("http://www.mbrace.or.jp/od/O/" + ss1 + "/ON" + kabe + ".html", "c:" + File1 + "kt.txt")
-        If Err.Number <> 0 Then
-            wb.Dispose()
-            Exit Sub
-        End If
         wb.Dispose()
 
         itiban = "c:" + File1 + "kt.txt"
