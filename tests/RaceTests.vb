@@ -65,6 +65,12 @@ Public Class RaceTests
         Assert.That(f.Label856.Text, [Is].EqualTo(f.Label387.Text))
         ' Race 12 has not run: its odds are loaded.
         Assert.That(f.Label22.Text, Does.Match("^\d+\.\d$"))
+        ' The 今節 chart's recent rates are the combined chart's.
+        Dim chart As Object = Program.Field(f, "_Chart1")
+        Program.Click(f.Button25)
+        Dim recent = Enumerable.Range(0, 6).Select(Function(i) chart.Series("最近の勝率").Points(i).YValues(0)).ToArray()
+        Program.Click(f.Button19)
+        Assert.That(Enumerable.Range(0, 6).Select(Function(i) chart.Series("最近勝率").Points(i).YValues(0)), [Is].EqualTo(recent))
     End Sub
 
     ' M6 from the venue's list, then back to another venue

@@ -287,38 +287,38 @@ Partial Public Class Form1
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "1"
-        dr.Item(1) = Val(lts(1).Text) * 100
-        dr.Item(2) = Val(lssu(1).Text) * 100
+        dr.Item(1) = Val(lssu(1).Text) * 100
+        dr.Item(2) = Val(lts(1).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "2"
-        dr.Item(1) = Val(lts(2).Text) * 100
-        dr.Item(2) = Val(lssu(2).Text) * 100
+        dr.Item(1) = Val(lssu(2).Text) * 100
+        dr.Item(2) = Val(lts(2).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "3"
-        dr.Item(1) = Val(lts(3).Text) * 100
-        dr.Item(2) = Val(lssu(3).Text) * 100
+        dr.Item(1) = Val(lssu(3).Text) * 100
+        dr.Item(2) = Val(lts(3).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "4"
-        dr.Item(1) = Val(lts(4).Text) * 100
-        dr.Item(2) = Val(lssu(4).Text) * 100
+        dr.Item(1) = Val(lssu(4).Text) * 100
+        dr.Item(2) = Val(lts(4).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "5"
-        dr.Item(1) = Val(lts(5).Text) * 100
-        dr.Item(2) = Val(lssu(5).Text) * 100
+        dr.Item(1) = Val(lssu(5).Text) * 100
+        dr.Item(2) = Val(lts(5).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         dr = ds.Tables(0).NewRow
         dr.Item(0) = "6"
-        dr.Item(1) = Val(lts(6).Text) * 100
-        dr.Item(2) = Val(lssu(6).Text) * 100
+        dr.Item(1) = Val(lssu(6).Text) * 100
+        dr.Item(2) = Val(lts(6).Text) * 100
         ds.Tables(0).Rows.Add(dr)
 
         Return ds
