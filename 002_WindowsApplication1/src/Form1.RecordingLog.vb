@@ -54,6 +54,10 @@ Partial Public Class Form1
         ' The name is kenAB then yyMM, so for kenAB "A" it ends in sk\A plus the year and month,
         ' ".csv".
         FileOpen(i, "c:" & File1 & "sk\" & kenAB & fname & ".csv", OpenMode.Append)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
 
         For j = 0 To ListBox4.Items.Count - 1
 
@@ -62,7 +66,9 @@ Partial Public Class Form1
             j1 = Len(ListBox4.Items(j).ToString)
 
             ' Each list item is read as fixed-width columns by character position. The slices
-            ' overlap, so i29 spans characters 14 to 19.
+            ' overlap, so i29 spans characters 15 to 19. A slice past the end of a short item
+            ' stays empty.
+            i21 = "" : i22 = "" : i23 = "" : i24 = "" : i29 = "" : i6 = "" : i7 = "" : i8 = ""
             i21 = ListBox4.Items(j).ToString.Substring(0, 5)
             i22 = ListBox4.Items(j).ToString.Substring(6, 3)
             i23 = ListBox4.Items(j).ToString.Substring(10, 2)
@@ -71,7 +77,7 @@ Partial Public Class Form1
             i26 = ListBox4.Items(j).ToString.Substring(17, 3)
             i27 = ListBox4.Items(j).ToString.Substring(21, 4)
             i28 = ListBox4.Items(j).ToString.Substring(25, 4)
-            i29 = ListBox4.Items(j).ToString.Substring(14, 6)
+            i29 = ListBox4.Items(j).ToString.Substring(15, 5)
             i6 = ListBox4.Items(j).ToString.Substring(19, 8)
             i7 = ListBox4.Items(j).ToString.Substring(26, 2)
             i8 = ListBox4.Items(j).ToString.Substring(28, 8)
@@ -90,7 +96,7 @@ Partial Public Class Form1
             Write(i, "---")
             Write(i, "---")
             ' The leading apostrophe becomes part of the stored value. csv読む compares field 10
-            ' including it, as in "'  1-2".
+            ' including it, as in "'  1-2": the apostrophe and five characters.
             Write(i, "'" & i29)
             Write(i, i6)
             Write(i, "'" & i7)
