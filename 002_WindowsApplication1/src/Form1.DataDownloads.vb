@@ -349,6 +349,7 @@ Partial Public Class Form1
         Dim mydoc As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         mdw.DownloadFile("http://www1.mbrace.or.jp/od2/K/20" & tstx & "/" & files, "c:" & File1 & files)
         mdw.Dispose()
+        If Err.Number <> 0 Then Exit Sub
 
         Dim c2 As String
         Dim c1 As String = New String(" "c, 256)

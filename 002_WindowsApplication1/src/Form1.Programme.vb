@@ -391,6 +391,7 @@ Partial Public Class Form1
 
         wc.DownloadFile("http://www1.mbrace.or.jp/od2/B/20" & dx & "/" & Mywb, "c:" & Module1.File1 & Mywb)
         wc.Dispose()
+        If Err.Number <> 0 Then Exit Sub
 
         Dim s As New String(" "c, 256)
         F = "e " & C & Mywb & " c:" & Module1.File1
@@ -418,6 +419,7 @@ Partial Public Class Form1
 
         wc.DownloadFile("http://www1.mbrace.or.jp/od2/B/20" & dx & "/" & Mywb, "c:" & Module1.File1 & Mywb)
         wc.Dispose()
+        If Err.Number <> 0 Then Exit Sub
 
         Dim s As New String(" "c, 256)
         F = "e " & C & Mywb & " c:" & Module1.File1
