@@ -69,6 +69,12 @@ Public Class RecordTests
         Dim codes As String() = Enumerable.Range(0, 7).Select(Function(i) If(i = 0, "", b(head + 4 + i).Substring(2, 4))).ToArray()
         codes(6) = "6999"
         Program.WriteK(Yesterday, vv, codes, AddressOf Round)
+        ' Boat 1's lines of races 2 to 11 end before the start timing: races 1 and 12 give his.
+        Dim k As String() = Program.Lines("c:\mkt\fil\k" & Yesterday & ".txt")
+        For j As Integer = 23 To 222
+            If k(j).Length > 44 AndAlso k(j).Substring(6, 1) = "1" Then k(j) = k(j).Substring(0, 44)
+        Next
+        File.WriteAllLines(Path.Combine(Program.Dir, "c:\mkt\fil\k" & Yesterday & ".txt"), k)
         Program.SetField(f, "filxk", Yesterday)
         Program.Run(f, "成績書く")
 

@@ -144,7 +144,8 @@ Partial Public Class Form1
                 For r = 1 To 6
                     ac = new1(zz, sp) + 2
                     ' Fields come from fixed columns, so every runner line must be at least 58
-                    ' characters long.
+                    ' characters long; a field past the end of a shorter line stays empty.
+                    departcode(r) = "" : date0(r) = "" : jc1(r) = "" : jc3(r) = 0 : jc4(r) = "" : jc5(r) = "" : jc7(r) = 0
                     departcode(r) = school(zz, ac + r).Substring(8, 4)
                     date0(r) = school(zz, ac + r).Substring(2, 2)
                     jc1(r) = school(zz, ac + r).Substring(31, 4)
