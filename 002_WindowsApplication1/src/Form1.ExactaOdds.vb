@@ -124,11 +124,14 @@ Partial Public Class Form1
         Next
         ssds = 1
         ' If the heading appears more than once in the first 155 entries, l ends on the last
-        ' match. Every odds offset below is counted from it.
+        ' match. Every odds offset below is counted from it; without the heading the routine ends
+        ' as for a short page.
+        l = 0
         For ssds = 1 To 155
 
             If dal(ssds) = "2連単オッズ" Then l = ssds
         Next
+        If l = 0 Then Exit Sub
 
         ' These are the 30 ordered first-second pairs of boats 1 to 6. Index order is first boat,
         ' then second boat.
@@ -197,8 +200,9 @@ Partial Public Class Form1
         q2(30) = dal(l + 72)
 
         For btu1 As Integer = 1 To 30
-            ' "0.0" is replaced by "999.9" so that it sorts to the end of the ascending order.
-            If q2(btu1) = "0.0" Then q2(btu1) = "999.9"
+            ' "0.0" or text that is no number is replaced by "999.9" so that it sorts to the end of
+            ' the ascending order.
+            If Val(q2(btu1)) = 0 Then q2(btu1) = "999.9"
         Next
 
         ' Mode 0 shows the odds in fixed combination order, before sorting.

@@ -527,9 +527,11 @@ Partial Public Class Form1
         Next kz
 
 
+        n2 = 0
         For jj = 1 To 155
             If tdm(jj) = "2連単オッズ" Then n2 = jj
         Next jj
+        If n2 = 0 Then Exit Sub
 
         dm1(1) = "1-2"
         dm1(2) = "1-3"
@@ -597,8 +599,8 @@ Partial Public Class Form1
         bmm(29) = tdm(n2 + 60)
         bmm(30) = tdm(n2 + 72)
         For kz = 1 To 30
-            ' "0.0" becomes 999.9 so that it sorts after every real price.
-            If bmm(kz) = "0.0" Then bmm(kz) = "999.9"
+            ' "0.0" or text that is no number becomes 999.9 so that it sorts after every real price.
+            If Val(bmm(kz)) = 0 Then bmm(kz) = "999.9"
         Next kz
 
         ' With ozgurafu at 0, the 30 labels show combinations in table order, before the sort.

@@ -117,10 +117,11 @@ Partial Public Class Form1
         Next z
 
         ' Only the first 155 entries are searched and the last match wins. If the header is
-        ' absent, the index stays 0 and the offsets below count from the start of racestr.
+        ' absent, the index stays 0 and the call ends with the labels and lists unchanged.
         For z = 1 To 155
             If racestr(z) = "3連単オッズ" Then 告開始行数 = z
         Next z
+        If 告開始行数 = 0 Then Exit Sub
 
         ' Each row of the odds table gives one value per first boat, so row k fills ods(k),
         ' ods(20+k), ods(40+k) up to ods(100+k). Rows 1, 5, 9, 13 and 17 step three entries per
